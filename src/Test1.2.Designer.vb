@@ -1,0 +1,55 @@
+Partial Class Test1
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents _Subject_11 As System.Windows.Forms.Button
+    Public WithEvents _Subject_10 As System.Windows.Forms.Button
+    Public WithEvents _Subject_9 As System.Windows.Forms.Button
+    Public WithEvents _Subject_8 As System.Windows.Forms.Button
+    Public WithEvents _Subject_7 As System.Windows.Forms.Button
+    Public WithEvents _Subject_6 As System.Windows.Forms.Button
+    Public WithEvents _Verb_19 As System.Windows.Forms.Button
+    Public WithEvents _Verb_18 As System.Windows.Forms.Button
+    Public WithEvents _Object_5 As System.Windows.Forms.Button
+    Public WithEvents _Object_4 As System.Windows.Forms.Button
+    Public WithEvents _Object_3 As System.Windows.Forms.Button
+    Public WithEvents _Object_2 As System.Windows.Forms.Button
+    Public WithEvents _Object_1 As System.Windows.Forms.Button
+    Public WithEvents _Object_0 As System.Windows.Forms.Button
+    Public WithEvents _Verb_17 As System.Windows.Forms.Button
+    Public WithEvents _Verb_16 As System.Windows.Forms.Button
+    Public WithEvents _Verb_15 As System.Windows.Forms.Button
+    Public WithEvents _Verb_8 As System.Windows.Forms.Button
+    Public WithEvents _Verb_7 As System.Windows.Forms.Button
+    Public WithEvents _Verb_6 As System.Windows.Forms.Button
+    Public WithEvents _Verb_14 As System.Windows.Forms.Button
+    Public WithEvents _Verb_13 As System.Windows.Forms.Button
+    Public WithEvents _Verb_12 As System.Windows.Forms.Button
+    Public WithEvents _Verb_11 As System.Windows.Forms.Button
+    Public WithEvents _Verb_10 As System.Windows.Forms.Button
+    Public WithEvents _Verb_9 As System.Windows.Forms.Button
+    Public WithEvents _Dative_5 As System.Windows.Forms.Button
+    Public WithEvents _Dative_4 As System.Windows.Forms.Button
+    Public WithEvents _Rest_5 As System.Windows.Forms.Button
+    Public WithEvents _Rest_4 As System.Windows.Forms.Button
+    Public WithEvents _Subject_5 As System.Windows.Forms.Button
+    Public WithEvents _Subject_4 As System.Windows.Forms.Button
+    Public WithEvents _Rest_3 As System.Windows.Forms.Button
+    Public WithEvents _Rest_2 As System.Windows.Forms.Button
+    Public WithEvents _Rest_1 As System.Windows.Forms.Button
+    Public WithEvents _Rest_0 As System.Windows.Forms.Button
+    Public WithEvents _Dative_3 As System.Windows.Forms.Button
+    Public WithEvents _Dative_2 As System.Windows.Forms.Button
+    Public WithEvents _Dative_1 As System.Windows.Forms.Button
+    Public WithEvents _Dative_0 As System.Windows.Forms.Button
+    Public WithEvents _Verb_5 As System.Windows.Forms.Button
+    Public WithEvents _Verb_4 As System.Windows.Forms.Button
+    Public WithEvents _Verb_3 As System.Windows.Forms.Button
+    Public WithEvents _Verb_2 As System.Windows.Forms.Button
+    Public WithEvents _Verb_1 As System.Windows.Forms.Button
+    Public WithEvents _Verb_0 As System.Windows.Forms.Button
+    Public WithEvents _Subject_3 As System.Windows.Forms.Button
+    Public WithEvents _Subject_2 As System.Windows.Forms.Button
+    Public WithEvents _Subject_1 As System.Windows.Forms.Button
+    Public WithEvents _Subject_0 As System.Windows.Forms.Button
+    Public WithEvents Hints0 As System.Windows.Forms.Label
+End Class

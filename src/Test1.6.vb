@@ -1,0 +1,325 @@
+Partial Class Test1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub UserAnswerJoin()
+        Dim uansparts(1) As String, tcest(2) As String
+        ' Any ! or ? typed into the English part is dropped, because the closing mark is added
+        ' later from verbrightchar.
+        If InStr(useranswerpart(1, 0), "!") > 0 Then useranswerpart(1, 0) = Replace(useranswerpart(1, 0), "!", "")
+        If InStr(useranswerpart(1, 0), "?") > 0 Then useranswerpart(1, 0) = Replace(useranswerpart(1, 0), "?", "")
+        Dim uj As Short
+        ' uans is only ever appended to below, so both slots must start empty on every call.
+        Array.Clear(uans, 0, uans.Length)
+        ' -(x = y) turns a VB Boolean (True = -1) into a column index: 1 when the match holds,
+        ' else 0. Here the first part's column 1 is used when useradj equals its default value.
+        If Not que Or useranswerpart(0, -(useradj = Nothing)) = "" Or useranswerpart(1, 0) = "" Then
+            ' Not a question, or the first or the English part of the answer is empty:
+            ' join the parts as they stand.
+            If endhe Then
+                ' Chr(160) closes the \cf6 control word in place of a plain space, so the opening
+                ' subject has no " The " or " He}" pattern and keeps its capital at the
+                ' lower-casing step.
+                If useranswerpart(0, -(useradj = Nothing)) <> "" Then uans(1) = "{\cf6" & Chr(160) & useranswerpart(0, -(useradj = Nothing)) & "} "
+                If useranswerpart(1, 0) <> "" Then uans(1) = uans(1) & "{\cf11 " & useranswerpart(1, 0) & "} "
+            End If
+            For uj = 0 To 1
+                uans(0) = uans(0) & useranswerpart(uj, -(useradj = uj))
+                If useranswerpart(uj, -(useradj = uj)) <> "" Then uans(0) = uans(0) & " "
+            Next
+        Else
+
+            Array.Clear(uansparts, 0, uansparts.Length)
+            Array.Clear(tcest, 0, tcest.Length)
+
+            ' For a question, check whether the English part starts with an auxiliary verb
+            ' (am, is, be, are, was, had, were, will).
+            tcest(0) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 3)
+            tcest(1) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 4)
+            tcest(2) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 5)
+            ' The trailing space in each prefix matches whole words only, so "isle" or "wasp" is
+            ' not taken for an auxiliary.
+            If tcest(0) = "am " Or tcest(0) = "is " Or tcest(0) = "be " Or tcest(1) = "are " Or tcest(1) = "was " Or tcest(1) = "had " Or _
+                    tcest(2) = "were " Or tcest(2) = "will " Then
+
+                ' Move the auxiliary verb in front of the subject.
+                uansparts(0) = Mid(useranswerpart(1, 0), InStr(useranswerpart(1, 0), " ") + 1)
+                uansparts(1) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), InStr(useranswerpart(1, 0), " ") - 1)
+                uansparts(1) = UCase(Microsoft.VisualBasic.Left(uansparts(1), 1)) & Mid(uansparts(1), 2)
+
+            Else
+
+                ' Otherwise form the question with Do, Does or Did.
+                If verbindex = 0 Or verbindex = 1 Then uansparts(1) = "Do"
+                If verbindex = 2 Then uansparts(1) = "Does"
+                If verbindex = 5 Or verbindex = 6 Then uansparts(1) = "Did"
+                uansparts(0) = presentstem
+                If neg Then uansparts(0) = "not " & presentstem
+            End If
+
+            ' The RTF version puts the subject after "{\cf6 " with a real space, so a moved
+            ' subject such as " He}" is lower-cased later.
+            If endhe Then uans(1) = "{\cf11 " & uansparts(1) & "} {\cf6 " & useranswerpart(0, -(useradj = Nothing)) & _
+                "} {\cf11 " & uansparts(0) & "} "
+            uans(0) = uansparts(1) & " " & useranswerpart(0, -(useradj = Nothing)) & " " & uansparts(0) & " "
+
+        End If
+
+        For uj = 2 To 4
+            If endhe Then
+                If uj = 2 And useranswerpart(2, -(useradj = 2)) <> "" Then uans(1) = uans(1) & "{\cf2 " & useranswerpart(2, -(useradj = 2)) & "}"
+                If uj = 3 And useranswerpart(3, -(useradj = 3)) <> "" Then uans(1) = uans(1) & "{\cf10 " & useranswerpart(3, -(useradj = 3)) & "}"
+                If uj = 4 And useranswerpart(4, -(useradj = 4)) <> "" Then uans(1) = uans(1) & "{\cf12 " & useranswerpart(4, -(useradj = 4)) & "}"
+                If useranswerpart(uj, -(useradj = uj)) <> "" Then uans(1) = uans(1) & " "
+            End If
+            uans(0) = uans(0) & useranswerpart(uj, -(useradj = uj))
+            If useranswerpart(uj, -(useradj = uj)) <> "" Then uans(0) = uans(0) & " "
+        Next
+
+        Dim nstring As String
+        For uj = 0 To 1
+            ' Trim first, then collapse repeated spaces until none are left. InStr returning
+            ' Nothing means 0, so no match.
+            uans(uj) = Trim(uans(uj))
+            Do
+                uans(uj) = Replace(uans(uj), "  ", " ")
+            Loop Until InStr(uans(uj), "  ") = Nothing
+
+            If uans(uj) <> "" Then
+                uans(uj) = uans(uj) & "."
+                ' verbindex is -1 until a verb is chosen, and then every sentence ends with a full
+                ' stop.
+                If verbindex > -1 Then
+                    ' Replace acts on every "." in the string, not only the one just added.
+                    If verbrightchar = "!" Then uans(uj) = Replace(uans(uj), ".", "!")
+                    If verbrightchar = "?" Then uans(uj) = Replace(uans(uj), ".", "?")
+                End If
+
+                ' Lower-case words that do not start the sentence.
+                nstring = " "
+                ' In the RTF text a word is followed by "}" where its colour group closes, so the
+                ' pronoun patterns end with "}" instead of a space.
+                If uj = 1 Then nstring = "}"
+                uans(uj) = Replace(uans(uj), " The ", " the ")
+                uans(uj) = Replace(uans(uj), " This ", " this ")
+                uans(uj) = Replace(uans(uj), " These ", " these ")
+                uans(uj) = Replace(uans(uj), " That ", " that ")
+                uans(uj) = Replace(uans(uj), " Those ", " those ")
+                uans(uj) = Replace(uans(uj), " My ", " my ")
+                uans(uj) = Replace(uans(uj), " Your ", " your ")
+                uans(uj) = Replace(uans(uj), " Our ", " our ")
+                uans(uj) = Replace(uans(uj), " You ", " you ")
+                uans(uj) = Replace(uans(uj), " S/he" & nstring, " s/he" & nstring)
+                uans(uj) = Replace(uans(uj), " He" & nstring, " he" & nstring)
+                uans(uj) = Replace(uans(uj), " She" & nstring, " she" & nstring)
+                uans(uj) = Replace(uans(uj), " It" & nstring, " it" & nstring)
+                uans(uj) = Replace(uans(uj), " We" & nstring, " we" & nstring)
+                uans(uj) = Replace(uans(uj), " They" & nstring, " they" & nstring)
+            End If
+        Next
+
+        If endhe Then
+            nstring = ""
+            ' The RTF text also counts control words, so its limit for the smaller \fs32 font is
+            ' higher than the 80 used for plain text.
+            If Len(uans(1)) > 115 Then nstring = "\fs32 "
+            ' rtfheader opens the RTF group, and the "\par}" appended here closes it.
+            AnswerUser.Rtf = rtfheader & nstring & uans(1) & "\par}"
+        Else
+            nstring = ""
+            If Len(uans(0)) > 80 Then nstring = "\fs32 "
+            AnswerUser.Rtf = rtfheader & nstring & uans(0) & "\par}"
+        End If
+
+    End Sub
+
+    Private Sub ToggleAnswers_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        ToggleAnswers.Click
+        ' anscorr alternates between 0 and 1. The column -endhe is 1 when endhe is True.
+        If anscorr = Nothing Then
+            AnswerCorrect.Rtf = rtfheader & answer(1, -endhe) & "\par}"
+            anscorr = 1
+        Else
+            AnswerCorrect.Rtf = rtfheader & answer(0, -endhe) & "\par}"
+            anscorr = Nothing
+        End If
+    End Sub
+
+    Private Sub Quit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        Quit.Click
+        EndTest(0)
+    End Sub
+
+    Private Sub SetQuestion()
+        SetQuest(0)
+        If selecterr Then
+            ' If sentence selection error, tell user - end program.
+            MessageE.UserMInfo.Text = selerr
+            MessageE.ShowDialog(Me)
+            Me.Hide()
+            SetUp.Show()
+        Else
+            ' -endhl is 1 when endhl is True, which selects quest(0). Otherwise quest(2) is shown.
+            Question.Rtf = rtfheader & quest(2 - (2 * -endhl)) & "\par}"
+            AnswerUser.Rtf = ""
+            Shape4.BackColor = ColorTranslator.FromOle(RGB(255, 255, 255))
+            AnswerCorrect.BackColor = ColorTranslator.FromOle(RGB(255, 255, 255))
+            AnswerCorrect.Visible = False
+            AnswerCorrect.Rtf = rtfheader & answer(0, -endhe) & "\par}"
+            anscorr = Nothing
+            TranslationHint.Visible = False
+            Hints0.Visible = False
+            ' trhint is -1 while hints are off and 0 once they are shown.
+            trhint = -1
+            If thint Then
+                TranslationHint.Visible = True
+                Hints0.Visible = True
+                trhint = Nothing
+            End If
+            ShowTranslationHint()
+            OK.Text = "OK"
+            _Smiley_0.Visible = False
+            _Smiley_1.Visible = False
+            ' -1 means no verb or subject chosen yet, which also stops UserAnswerJoin from
+            ' applying ! or ?.
+            verbindex = -1
+            subjectindex = -1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' With N omitted it is 0, which shows the verb-ending hint.
+    ''' </summary>
+    Private Sub ShowTranslationHint(Optional ByVal N As Short = Nothing)
+        If Not thint Then Exit Sub
+        Dim addTint1, addTint2 As String
+        Select Case N
+            Case 0
+                addTint1 = "\f1\fs28\cf2 Work out the \cf13 ending of the verb \cf2 first to get the "
+                addTint2 = "\cf11 person\cf2 , \cf11 number\cf2 , \cf11 tense\cf2 , and \cf11 voice"
+                If levelopt = 4 Then addTint2 = "\cf11 person\cf2 , \cf11 number\cf2 , and \cf11 tense"
+                If levelopt < 4 Then
+                    addTint2 = "\cf11 person \cf2 / \cf11 number \cf2 (\cf12 I\cf2 , \cf12 you (s)\cf2 , \cf12 he/she/it\cf2 , \cf12 we\cf2 , \cf12 you (p)\cf2 , \cf12 they\cf2 )"
+                    If levelopt = 2 Or levelopt = 3 Then
+                        addTint2 = addTint2 & " and \cf11 tense"
+                    End If
+                End If
+                addTint2 = addTint2 & "\cf2 ."
+
+            Case 1
+                addTint1 = "\f1\fs28\cf2 As you have chosen a \cf13 Singular Subject\cf2 , "
+                addTint2 = "check that the \cf11 verb \cf2 has a \cf13 'he/she/it' \cf2 ending to agree with it."
+
+            Case 2
+                addTint1 = "\f1\fs28\cf2 As you have chosen a \cf13 Plural Subject\cf2 , "
+                addTint2 = "check that the \cf11 verb \cf2 has a \cf13 'they' \cf2 ending to agree with it."
+
+            Case 3
+                addTint1 = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'I'\cf2 , \cf13 'we'\cf2 , or \cf13 'you' \cf2 ending, "
+                addTint2 = "this ending is the \cf13 Subject \cf2 of the sentence."
+
+            Case 4
+                addTint1 = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'he/she/it' \cf2 ending, "
+                addTint2 = "see if there is a \cf13 Singular Subject \cf2 to agree with it."
+
+            Case 5
+                addTint1 = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'they' \cf2 ending, "
+                addTint2 = "see if there is a \cf13 Plural Subject \cf2 to agree with it."
+
+            Case 6
+                addTint1 = "\f1\fs28\cf2 Find the \cf13 Object \cf2 (if any) \cf12  [Usual endings:- \cf11 -am/-um/-em \cf10 (Sing.)" & _
+                    "\cf12 , \cf11 -as/-os/-a \cf10 (Plur.)\cf12 ]\cf2 ."
+                addTint2 = ""
+
+            Case 7
+                addTint1 = "\f1\fs28\cf2 Look for an \cf13 Indirect Object \cf2 if the verb means e.g. "
+                addTint2 = "\cf11 say\cf2 , \cf11 reply\cf2 , \cf11 give\cf2 , \cf11 hand over\cf2 , \cf11 show \cf10 (to ...)\cf2" & _
+                    " ; or \cf11 prepare \cf10 (for ...)\cf2 ."
+
+            Case 8
+                addTint1 = "\f1\fs28\cf2 If there are any words left to translate, these will be the \cf13 Rest \cf2 " & _
+                    "(usually a \cf11 Prepositional Phrase \cf2 or an \cf11 Adverb\cf2 )."
+                addTint2 = ""
+
+            Case 9
+                addTint1 = "\f1\fs28\cf2 Always work out the \cf13 Subject \cf2 with the \cf13 Verb \cf2 "
+                addTint2 = "as \cf12 the ending of the Verb must always be or agree with the Subject \cf2."
+
+            Case Else
+                addTint1 = "\f1\fs28\cf10 (No translation hint available.)"
+                addTint2 = ""
+        End Select
+        TranslationHint.Rtf = rtfheader & addTint1 & addTint2 & "\par}"
+    End Sub
+
+    Private Sub EndHigh_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        EndHigh.CheckStateChanged
+        ' Changes made while the form is still being set up make no sound and leave endhl alone.
+        If Not IsInitialized Then Exit Sub
+        If Not nosound Then
+            My.Computer.Audio.Stop()
+            My.Computer.Audio.Play( _
+        My.Resources.SOUNDS_CLICK05, AudioPlayMode.Background)
+        End If
+        If EndHigh.CheckState = CheckState.Checked Then
+            endhl = True
+        Else
+            ' Nothing assigned to a Boolean gives False.
+            endhl = Nothing
+        End If
+        Question.Rtf = rtfheader & quest(2 - (2 * -endhl)) & "\par}"
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        Timer1.Tick
+        ' seconds is raised before the division, so it is never 0 there. Score 5 after 150 seconds
+        ' gives Int(300 / 150) = 2 per minute.
+        seconds = seconds + 1
+        speed = Int((score * 60) / seconds)
+        If countdownon Then
+            ' Val returns 0 for empty or non-numeric text, which counts as time up.
+            Dim timeleft As Short = Val(TimeLeft2.Text)
+            If timeleft > Nothing Then
+                timeleft = timeleft - 1
+                TimeLeft2.Text = Trim(Str(timeleft))
+            Else
+                ' The label stays at 0, so TestOver is called on every tick while no modal dialog
+                ' is open.
+                If Not modalopen Then TestOver(1, 1)
+            End If
+        End If
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        Timer2.Tick
+        If midiexists And Not nomusic Then CheckMidi(midiplayed, midistartpoint, midiendpoint)
+    End Sub
+
+    Private Sub Test1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Dim gg As Short = e.KeyCode
+        Dim hh As Short = e.KeyData \ &H10000
+        ' Key codes 114 and 115 are F3 and F4.
+        If gg = 114 Then ToggleMidi()
+        If gg = 115 Then ToggleWave()
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        ' End stops the program at once, and only when QuitApp(0) returns True.
+        If QuitApp(0) Then
+            End
+        End If
+    End Sub
+
+    Private Sub mnuSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSearch.Click
+        ' Sending F1 reuses the help that the F1 key already opens.
+        SendKeys.SendWait("{F1}")
+    End Sub
+
+    Private Sub mnuMidi_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuMidi.Click
+        ToggleMidi()
+    End Sub
+
+    Private Sub mnuWave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuWave.Click
+        ToggleWave()
+    End Sub
+
+End Class
