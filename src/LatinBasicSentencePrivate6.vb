@@ -7,8 +7,6 @@ Imports System.Security.AccessControl
 
 Partial Module LatinBasicSentence
 
-    Declare Function GetUserName Lib "advapi32.dll" Alias "GetUserNameA" (ByVal lpBuffer As String, ByRef nSize As Integer) As Integer
-    Public Declare Function ReleaseCapture Lib "user32" () As Integer
 
     Public Sub UpdateHighScores(N As Short)
         Dim go, m As Short, af, tt, tx0, tx1, tx2, tx3, tx4, tx5 As String, newhigh, makea250 As Boolean
