@@ -256,7 +256,7 @@ Module VerbGrammar
             ' A plain question takes the negative auxiliary ("do not", "did not") so there is a
             ' word to move in front of the subject. The " not " is removed here unless N is set,
             ' so the example becomes "do you (s) know".
-            If Not N Then LatinBasicSentence.engq = Replace(LatinBasicSentence.engq, " not ", " ")
+            If Not N Then LatinBasicSentence.engq = Trim(Replace(LatinBasicSentence.engq & " ", " not ", " "))
         End If
     End Sub
 
