@@ -250,7 +250,8 @@ Partial Friend Class SetUp
     End Sub
 
     Private Sub ContentList_SelectedIndexChanged _
-      (ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+      (ByVal eventSender As Object, ByVal eventArgs As EventArgs) _
+      Handles ContentList.SelectedIndexChanged
         If Not IsInitialized Then Exit Sub
 
         If Not LatinBasicSentence.nosound Then
@@ -417,7 +418,8 @@ Partial Friend Class SetUp
     End Sub
 
     Private Sub PassiveOnly_CheckStateChanged _
-      (ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+      (ByVal eventSender As Object, ByVal eventArgs As EventArgs) _
+      Handles PassiveOnly.CheckStateChanged
         If Not IsInitialized Then Exit Sub
         If Not LatinBasicSentence.nosound Then
             My.Computer.Audio.Stop() ' To stop any annoying sounds!
@@ -430,7 +432,8 @@ Partial Friend Class SetUp
     End Sub
 
     Private Sub NoPersPron_CheckStateChanged _
-      (ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+      (ByVal eventSender As Object, ByVal eventArgs As EventArgs) _
+      Handles NoPersPron.CheckStateChanged
         If Not IsInitialized Then Exit Sub
         If Not LatinBasicSentence.nosound Then
             My.Computer.Audio.Stop() ' To stop any annoying sounds!
@@ -444,7 +447,8 @@ Partial Friend Class SetUp
     End Sub
 
     Private Sub vPerfect_CheckStateChanged _
-      (ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+      (ByVal eventSender As Object, ByVal eventArgs As EventArgs) _
+      Handles vPerfect.CheckStateChanged
         If Not IsInitialized Then Exit Sub
         If Not LatinBasicSentence.nosound Then
             My.Computer.Audio.Stop() ' To stop any annoying sounds!
@@ -457,7 +461,8 @@ Partial Friend Class SetUp
     End Sub
 
     Private Sub NoNeuter_CheckStateChanged _
-      (ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+      (ByVal eventSender As Object, ByVal eventArgs As EventArgs) _
+      Handles NoNeuter.CheckStateChanged
         If Not IsInitialized Then Exit Sub
         If Not LatinBasicSentence.nosound Then
             My.Computer.Audio.Stop() ' To stop any annoying sounds!
