@@ -266,7 +266,8 @@ Partial Friend Class SetUp
                 If theDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then fileP = theDialog.FileName
             End If
             If fileP <> "" Then
-                fileN = Mid(fileP, InStrRev(fileP, "\") + 1)
+                ' The file dialog gives "/" paths under Mono, the demo path "\" ones.
+                fileN = Mid(fileP, InStrRev(Replace(fileP, "/", "\"), "\") + 1)
                 Try
                     Dim sr As IO.StreamReader = New IO.StreamReader(fileP, System.Text.Encoding.UTF8)
                     Do While sr.Peek >= 0

@@ -45,6 +45,7 @@ Public Class GrammarTests
         t.Start()
         Form.LoadFile.PerformClick()
         Assert.That(loaded, [Is].True)
+        Assert.That(fileN, [Is].EqualTo("Grammar Test.txt"))
     End Sub
 
     ''' <summary>
