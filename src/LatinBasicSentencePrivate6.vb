@@ -99,6 +99,7 @@ Partial Module LatinBasicSentence
             F.Close()
 
         End If
+        newhigh = False
         LoadTop250()
         For m = 0 To 249
             ' The score field ends at column 57: rank 3, gap 2, name 22, time and date 15, then

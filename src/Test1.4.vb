@@ -444,7 +444,7 @@ Partial Class Test1
 
         ' The heshe pronoun stored for the "He / she / it" button is put back to that label so the
         ' comparison below can match the button.
-        If LatinBasicSentence.useranswerpart(0, 0) = LatinBasicSentence.heshe Then LatinBasicSentence.useranswerpart(0, 0) = "He / she / it"
+        If LCase(LatinBasicSentence.useranswerpart(0, 0)) = LatinBasicSentence.heshe Then LatinBasicSentence.useranswerpart(0, 0) = "He / she / it"
         ' Clicking the subject that is already chosen clears it.
         If LCase(LatinBasicSentence.useranswerpart(0, 0)) = LCase(sender.Text) Then
 

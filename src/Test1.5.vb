@@ -10,7 +10,7 @@ Partial Friend Class Test1
 
         ' The comparison ignores case because the stored verb may have had its first letter
         ' capitalised below, so it can differ from the button text.
-        If LCase(useranswerpart(1, 0)) = LCase(sender.Text) Then
+        If LCase(useranswerpart(1, 0)) = LCase(Replace(Replace(sender.Text, "!", ""), "?", "")) Then
             verbindex = -1
             useranswerpart(1, 0) = ""
             ' Only codes 1 to 4 are reset here; codeq(1, 0, 1) is left as it was.

@@ -23,11 +23,7 @@ Partial Friend Class Test1
     ''' This string starts as Nothing, not as an empty string.
     ''' </summary>
     Private rtfheader As String
-    ''' <summary>
-    ''' This array has no size until it is assigned or ReDim'd. Until then it is Nothing, so UBound
-    ''' or Length on it fails.
-    ''' </summary>
-    Private uans() As String
+    Private uans(1) As String
     ''' <summary>
     ''' These Short fields start at 0 and hold only -32768 to 32767. With Visual Basic's default
     ''' overflow checking, going past that range throws an OverflowException rather than wrapping.
