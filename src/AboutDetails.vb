@@ -4,13 +4,14 @@ Friend Class AboutDetails
 	Inherits System.Windows.Forms.Form
 	Private Sub AboutInfo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _AboutInfo_2.Click, _AboutInfo_1.Click, _AboutInfo_0.Click
 		LatinBasicSentence.activateform = False
-		' Hide rather than Close keeps the form undisposed for reshowing.
-		Me.Hide()
+		' Closing a modal dialog leaves it undisposed, and under Mono only Close (not Hide)
+		' enables the other forms again.
+		Me.Close()
 	End Sub
 	
 	Private Sub AboutDetails_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Click
 		LatinBasicSentence.activateform = False
-		Me.Hide()
+		Me.Close()
 	End Sub
 	
 	Private Sub AboutDetails_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated

@@ -4,7 +4,7 @@ Friend Class MessageE
         ' runs.
         If nosound = False Then My.Computer.Audio.Stop() : My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09, AudioPlayMode.Background)
         activateform = False
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub MessageE_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' True only while this dialog has focus.

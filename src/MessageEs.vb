@@ -3,7 +3,7 @@ Friend Class MessageEs
         ' Stop cuts off any earlier sound first, so clicks never overlap.
         If nosound = False Then My.Computer.Audio.Stop() : My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09, AudioPlayMode.Background)
         activateform = False
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub MessageEs_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         modalopen = True

@@ -9,8 +9,9 @@ Friend Class Purchase
 			My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09,AudioPlayMode.Background)
 		End If
 		activateform = False
-		' Hide keeps the form undisposed so it can be shown again.
-		Me.Hide()
+		' Closing a modal dialog leaves it undisposed, and under Mono only Close (not Hide)
+		' enables the other forms again.
+		Me.Close()
 	End Sub
 	
 	Private Sub Purchase_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated

@@ -30,7 +30,7 @@ Friend Class WellDone
         End If
 
         activateform = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
