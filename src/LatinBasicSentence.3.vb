@@ -25,7 +25,6 @@ Partial Module LatinBasicSentence
                 cc = "{\cf12 "
 
         End Select
-        cc = ""
         neText = "ne "
         If QQ = 0 Then neText = "{\cf11\i ne} "
         s(0) = sentencepart(P, 0)
@@ -35,8 +34,8 @@ Partial Module LatinBasicSentence
             LenBeforePart = InStr(s(0), "\ul ")
             If LenBeforePart > 0 And LenBeforePart = LenBeforeSP - 3 Then LenBeforeSP = 0
         End If
-        ' Part 4 takes its split point from the text after the first space.
-        If P = 4 Then LenBeforeSP = InStr(Mid(s(0), LenBeforeSP + 1), " ")
+        ' Part 4 (preposition and noun) is split at its second space.
+        If P = 4 Then LenBeforeSP = InStr(LenBeforeSP + 1, s(0), " ")
         If LenBeforeSP > 0 Then
             s(1) = Left(s(0), LenBeforeSP - 1)
             s(2) = Mid(s(0), LenBeforeSP + 1)

@@ -142,4 +142,16 @@ Public Class GrammarTests
                                             p(5) = "qn", p(5) <> "-", 1), [Is].EqualTo(p(6)))
     End Sub
 
+    ''' <summary>
+    ''' -ne joins the first word of a part, or the noun after the preposition of a rest part; the
+    ''' coloured copy keeps the part's colour and closes its group.
+    ''' </summary>
+    <TestCase(0S, "puella", "puellane ", "{\cf6 puella{\cf11 ne} }")>
+    <TestCase(4S, "a regibus fortibus", "a regibusne fortibus ", "{\cf12 a regibus{\cf11 ne} fortibus }")>
+    Public Sub AddNeToPartJoinsNeToItsWord(part As Short, text As String, plain As String, coloured As String)
+        sentencepart(part, 0) = text
+        AddNeToPart(part, 1)
+        Assert.That({quest(0), quest(1)}, [Is].EqualTo({plain, coloured}))
+    End Sub
+
 End Class
