@@ -92,7 +92,7 @@ Partial Friend Class SetUp
                     ' comma at position 1) leaves the cleared value in place.
                     k = InStr(tei, ",")
                     If k = 0 Then
-                        FileError(word(p - 1, 0), L, 6)
+                        FileError(word(p - 1, 0), L, 2)
                         Exit For
                     End If
                     If k > 1 Then word(p, i) = VB.Left(tei, k - 1)
