@@ -13,11 +13,6 @@ Public Class DemoFileTests
         Return SententiaeLatinae.My.MyProject.Forms.SetUp
     End Function
 
-    ''' <summary>Raises Activated, as a window manager does when the form is shown.</summary>
-    Private Shared Sub Activate(f As Form)
-        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>
     ''' As a demo user: shows SetUp, clicks Load Sentence File, enters a name, clicks Start Test.
     ''' </summary>
@@ -25,12 +20,12 @@ Public Class DemoFileTests
     Public Sub LoadAndStartAsDemoUser()
         userstatus = 0
         SetUpForm.Show()
-        Activate(SetUpForm)
+        RaiseActivated(SetUpForm)
         nosound = True
         SetUpForm.LoadFile.PerformClick()
         SetUpForm.UserName3.Text = "Ann"
         SetUpForm.StartTest.PerformClick()
-        Activate(SententiaeLatinae.My.MyProject.Forms.Test1)
+        RaiseActivated(SententiaeLatinae.My.MyProject.Forms.Test1)
     End Sub
 
     <OneTimeTearDown>

@@ -6,12 +6,6 @@ Imports SententiaeLatinae.LatinBasicSentence
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class DialogTests
 
-    Private ReadOnly Property Forms As SententiaeLatinae.My.MyProject.MyForms
-        Get
-            Return SententiaeLatinae.My.MyProject.Forms
-        End Get
-    End Property
-
     <SetUp>
     Public Sub Quiet()
         userstatus = 0

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Answers a modal dialog that the code under test opens: a timer, pumped by the dialog's own
-''' message loop, waits until a visible form of the given name is open and then runs the answer
+''' message loop, waits until a visible form of the given name or title is open and then runs the answer
 ''' (for example a click on one of its buttons).
 ''' </summary>
 Public Module Dialogs
@@ -10,7 +10,7 @@ Public Module Dialogs
         AddHandler t.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    If f.Name = formName AndAlso f.Visible Then
+                    If (f.Name = formName Or f.Text = formName) AndAlso f.Visible Then
                         t.Stop()
                         t.Dispose()
                         answer(f)
@@ -24,6 +24,33 @@ Public Module Dialogs
     ''' <summary>Clicks the named button of the named dialog once it is open.</summary>
     Public Sub ClickWhenOpen(formName As String, buttonName As String)
         AnswerWhenOpen(formName, Sub(f) CType(f.Controls.Find(buttonName, True)(0), Button).PerformClick())
+    End Sub
+
+End Module
+
+''' <summary>
+''' Raises form events that a window manager would give; Xvfb without one gives no activation,
+''' and keys sent with SendKeys do not arrive.
+''' </summary>
+Friend Module FormEvents
+
+    ''' <summary>The program's default form instances.</summary>
+    ReadOnly Property Forms As SententiaeLatinae.My.MyProject.MyForms
+        Get
+            Return SententiaeLatinae.My.MyProject.Forms
+        End Get
+    End Property
+
+    Sub RaiseActivated(f As Form)
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+    End Sub
+
+    Sub PressKey(f As Form, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
+    End Sub
+
+    Sub ClickOn(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
 End Module

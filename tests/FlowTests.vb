@@ -2,35 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports SententiaeLatinae.LatinBasicSentence
 
-''' <summary>
-''' Raises form events that a window manager would give; Xvfb without one gives no activation,
-''' and keys sent with SendKeys do not arrive.
-''' </summary>
-Friend Module FormEvents
-
-    Sub RaiseActivated(f As Form)
-        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
-    End Sub
-
-    Sub PressKey(f As Form, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
-    End Sub
-
-    Sub ClickOn(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-End Module
-
 ''' <summary>A demo test as a user runs it: Start Test, the answer buttons, OK and Next, the end and the menus.</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class FlowTests
-
-    Private ReadOnly Property Forms As SententiaeLatinae.My.MyProject.MyForms
-        Get
-            Return SententiaeLatinae.My.MyProject.Forms
-        End Get
-    End Property
 
     ''' <summary>A demo user loads the demo file, enters a name and starts a level 1 test.</summary>
     <SetUp>

@@ -18,28 +18,13 @@ Public Class PrintTests
         End Using
     End Function
 
-    ''' <summary>Clicks OK in each of the named dialogs (by title) as they open, in turn.</summary>
-    Private Shared Sub OkWhenOpen(ParamArray titles As String())
-        Dim waiting As New Queue(Of String)(titles)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    If f.Visible AndAlso f.Text = waiting.Peek() Then
-                        waiting.Dequeue()
-                        If waiting.Count = 0 Then t.Stop()
-                        f.AcceptButton.PerformClick()
-                        Return
-                    End If
-                Next
-            End Sub
-        t.Start()
-    End Sub
-
     Private Shared Function PreviewPages(doc As PrintDocument) As PreviewPrintController
         Assume.That(PrinterSettings.InstalledPrinters.Count, [Is].GreaterThan(0), "needs an installed printer")
         doc.PrintController = New PreviewPrintController()
-        OkWhenOpen("Page Setup", "Print")
+        AnswerWhenOpen("Page Setup", Sub(setup)
+                                         AnswerWhenOpen("Print", Sub(print) print.AcceptButton.PerformClick())
+                                         setup.AcceptButton.PerformClick()
+                                     End Sub)
         Return doc.PrintController
     End Function
 
