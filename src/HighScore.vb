@@ -180,11 +180,12 @@ Friend Class HighScore
 			End If
 			If Not (Microsoft.VisualBasic.Left(line, 19) = "SENTENTIAE LATINAE " Or Microsoft.VisualBasic.Left(line, 8) = "Updated " Or line = "") Then
 				If printing250 Then
-					' Each And pairs one filter flag with its own test. These columns follow the
-					' top 250 file layout and match the ones FilterScores uses for top250.
+					' Each And pairs one filter flag with its own test. The date and "mult" columns
+					' follow the top 250 file layout; the question count is read after the first "/",
+					' as FilterScores does, since the "/" moves with the number of digits.
 					If onlydate And Mid(line, 35, 8) <> String.Format("{0:dd-MM-yy}", DateOnly.Value) Or
-						only1020 And Val(Mid(line, 66, 3)) > 20 Or
-						only1020 And Mid(line, 66, 3) = "/0 " Or
+						only1020 And Val(Mid(line, InStr(line, "/") + 1)) > 20 Or
+						only1020 And Val(Mid(line, InStr(line, "/") + 1)) < 1 Or
 						onlymult And Mid(line, 78, 4) <> "mult" Then skiprow = True
 					' Printed top 250 rows lose characters 43-44 of the file line.
 					line = Microsoft.VisualBasic.Left(line, 42) & Mid(line, 45)
@@ -192,8 +193,8 @@ Friend Class HighScore
 					' Top 10 file lines sit one to two columns left of top 250 lines, so their
 					' offsets differ.
 					If onlydate And Mid(line, 34, 8) <> String.Format("{0:dd-MM-yy}", DateOnly.Value) Or
-						only1020 And Val(Mid(line, 64, 3)) > 20 Or
-						only1020 And Mid(line, 64, 3) = "/0 " Or
+						only1020 And Val(Mid(line, InStr(line, "/") + 1)) > 20 Or
+						only1020 And Val(Mid(line, InStr(line, "/") + 1)) < 1 Or
 						onlymult And Mid(line, 76, 4) <> "mult" Then skiprow = True
 					' Adds a leading space and drops character 56, so the printed columns line up.
 					line = " " & Microsoft.VisualBasic.Left(line, 55) & Mid(line, 57)

@@ -82,6 +82,44 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>
+    ''' With "up to 20 questions" ticked, a printed table drops Ann's 20/24 and the zero rows: the
+    ''' page holds the title, Updated and two heading lines, then Bob's 12/12 alone.
+    ''' </summary>
+    <TestCase("Print10"), TestCase("Print250")>
+    Public Sub PrintedTableKeepsOnlyScoresOutOf20OrLess(button As String)
+        Dim folder = Path.Combine(Path.GetTempPath(), "pt" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Try
+            highf1 = Path.Combine(folder, "H1_t.txt") : highf2 = Path.Combine(folder, "H2_t.txt")
+            highheader = "T" : userstatus = 0 : passwordok = True : nosound = True
+            ZeroTopTen() : ZeroTop250()
+            For Each result In {"Ann 20 24 500", "Bob 12 12 400"}
+                Dim p = result.Split(" "c)
+                nameofuser = p(0) : score = p(1) : asked = p(2) : totalscore = p(3)
+                ClickWhenOpen("WellDone", "Contin")
+                UpdateHighScores(1)
+            Next
+            Dim h = SententiaeLatinae.My.MyProject.Forms.HighScore
+            h.Show()
+            RaiseActivated(h)
+            h.Under20Q.CheckState = CheckState.Checked
+            Dim pages = PreviewPages(h.PrintDocument1)
+            CType(h.Controls(button), Button).PerformClick()
+            ' Printed lines are the bands of dark pixels down the left of the page.
+            Dim page = CType(pages.GetPreviewPageInfo()(0).Image, Bitmap), lines = 0, inked = False
+            For y = 0 To page.Height - 1
+                Dim ink = Enumerable.Range(0, 200).Any(Function(x) page.GetPixel(x, y).GetBrightness() < 0.5)
+                If ink And Not inked Then lines += 1
+                inked = ink
+            Next
+            Assert.That(lines, [Is].EqualTo(5))
+        Finally
+            SententiaeLatinae.My.MyProject.Forms.HighScore = Nothing
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A few lines fit on the page; many lines, or one paragraph that wraps past the page, stop
     ''' inside the text, and printing on from there reaches the end.
     ''' </summary>
