@@ -49,6 +49,15 @@ Namespace Microsoft.VisualBasic.PowerPacks
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint, True)
         End Sub
 
+        ''' <summary>The form's automatic scaling moves and sizes the shapes with their container.</summary>
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each s As Shape In Shapes
+                If (specified And BoundsSpecified.Location) <> 0 Then s.Location = New Point(CInt(s.Location.X * factor.Width), CInt(s.Location.Y * factor.Height))
+                If (specified And BoundsSpecified.Size) <> 0 Then s.Size = New Size(CInt(s.Size.Width * factor.Width), CInt(s.Size.Height * factor.Height))
+            Next
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
