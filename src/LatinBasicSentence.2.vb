@@ -1663,7 +1663,7 @@ Partial Module LatinBasicSentence
                 ' The trailing space becomes the full stop.
                 answer(0, 0) = Left(answer(0, 0), Len(answer(0, 0)) - 1) & "."
 
-                Chin = Chr(160)
+                Chin = "\~"
                 If V(1) <> "" Then
                     answer(0, 1) = "{\cf11 " & V(1) & "} "
                     Chin = " "
@@ -1679,7 +1679,7 @@ Partial Module LatinBasicSentence
                 If Verb2 Then
                     answer(1, 0) = V(2) & " " & sentencepart(0, 1) & " " & sentencepart(1, 2) & " " & sentencepart(2, 1) & " " & sentencepart(3, 1) & " " & sentencepart(4, 1) & "."
                     If V(2) <> "" Then answer(1, 1) = "{\cf11 " & V(2) & "} "
-                    If sentencepart(0, 1) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf6" & Chr(160) & sentencepart(0, 1) & "} "
+                    If sentencepart(0, 1) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf6\~" & sentencepart(0, 1) & "} "
                     If sentencepart(1, 2) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf11 " & sentencepart(1, 2) & "} "
                     If sentencepart(2, 1) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf2 " & sentencepart(2, 1) & "} "
                     If sentencepart(3, 1) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf10 " & sentencepart(3, 1) & "} "

@@ -16,10 +16,10 @@ Partial Class Test1
             ' Not a question, or the first or the English part of the answer is empty:
             ' join the parts as they stand.
             If endhe Then
-                ' Chr(160) closes the \cf6 control word in place of a plain space, so the opening
-                ' subject has no " The " or " He}" pattern and keeps its capital at the
-                ' lower-casing step.
-                If useranswerpart(0, -(useradj = Nothing)) <> "" Then uans(1) = "{\cf6" & Chr(160) & useranswerpart(0, -(useradj = Nothing)) & "} "
+                ' The RTF non-breaking space \~ closes the \cf6 control word in place of a plain
+                ' space, so the opening subject has no " The " or " He}" pattern and keeps its
+                ' capital at the lower-casing step.
+                If useranswerpart(0, -(useradj = Nothing)) <> "" Then uans(1) = "{\cf6\~" & useranswerpart(0, -(useradj = Nothing)) & "} "
                 If useranswerpart(1, 0) <> "" Then uans(1) = uans(1) & "{\cf11 " & useranswerpart(1, 0) & "} "
             End If
             For uj = 0 To 1

@@ -35,8 +35,7 @@ Public Class FlowTests
     End Sub
 
     Private Function Said() As String
-        ' Mono shows the Chr(160) that starts the coloured subject as "?".
-        Return Forms.Test1.AnswerUser.Text.Trim().TrimStart("?"c).TrimEnd("."c).ToLower()
+        Return Forms.Test1.AnswerUser.Text.Trim().TrimEnd("."c).ToLower()
     End Function
 
     ''' <summary>Clicks Test1's answer buttons, keeping each click that builds the given answer further.</summary>
