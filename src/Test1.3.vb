@@ -97,6 +97,20 @@ Partial Friend Class Test1
         LatinBasicSentence.activateform = False
     End Sub
 
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        ' &H6 is WM_ACTIVATE, and a WParam of 0 means the form is losing the focus. Under Mono a
+        ' modal dialog sets Enabled False on this form first, and the form then drops the message,
+        ' so it still counts as active and its next Show raises no Activated. Taking it enabled
+        ' raises Deactivate as on Windows, where a modal dialog leaves Enabled as it is.
+        If m.Msg = &H6 AndAlso m.WParam = IntPtr.Zero AndAlso Not Enabled Then
+            Enabled = True
+            MyBase.WndProc(m)
+            Enabled = False
+            Return
+        End If
+        MyBase.WndProc(m)
+    End Sub
+
 
     Private Sub Test1_FormClosing(ByVal eventSender As Object, ByVal eventArgs As FormClosingEventArgs) Handles Me.FormClosing
         ' Once exiting has started, Application.Exit raises this event on every open form;

@@ -45,6 +45,11 @@ Friend Module FormEvents
         GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Hands the form the WM_ACTIVATE that a window manager's focus change gives (1 active, 0 not).</summary>
+    Sub SendActivate(f As Form, active As Integer)
+        GetType(Form).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Message.Create(f.Handle, &H6, New IntPtr(active), IntPtr.Zero)})
+    End Sub
+
     Sub PressKey(f As Form, key As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
     End Sub

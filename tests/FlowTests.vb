@@ -71,6 +71,20 @@ Public Class FlowTests
         Assert.That(Forms.Test1.Question.Rtf, Does.Not.Contain("\ul"))
     End Sub
 
+    ''' <summary>Under Mono a modal dialog disables the test form before the window manager's message arrives.</summary>
+    <Test>
+    Public Sub ADialogOverTheTestDeactivatesIt()
+        Dim deactivated = False
+        AddHandler Forms.Test1.Deactivate, Sub() deactivated = True
+        SendActivate(Forms.Test1, 1)
+        AnswerWhenOpen("TransHints1", Sub(f)
+                                           SendActivate(Forms.Test1, 0)
+                                           CType(f.Controls.Find("Contin", True)(0), Button).PerformClick()
+                                       End Sub)
+        Forms.Test1.Hints1.PerformClick()
+        Assert.That(deactivated)
+    End Sub
+
     <Test>
     Public Sub WrongAnswerGetsTheMarksEarnedAndTheComments()
         Forms.Test1._Verb_0.PerformClick()
