@@ -197,7 +197,7 @@ Partial Friend Class Test1
                 AnswerCorrect.BackColor = System.Drawing.ColorTranslator.FromOle(VB.RGB(223, 255, 223))
                 AnswerCorrect.Visible = True
                 AnswerCorrect.Rtf = rtfheader & "\f0\cf14+  \cf6C \cf11o \cf2r \cf6r \cf11e \cf2c \cf6t  \cf14+     \fs30" &
-                    "\cf15(\cf12 " & (VB.Trim(VB.Str(p))) & " \cf10out of \cf9 " & (VB.Trim(VB.Str(p))) & "\cf15)\par}"
+                    "\cf15(\cf12 " & (VB.Trim(VB.Str(p))) & " \cf10out of \cf9 " & (VB.Trim(VB.Str(p))) & "\cf15)}"
                 Marking.Visible = True
                 Analysis.Visible = True
                 DisplayComments(p, p)
@@ -213,7 +213,7 @@ Partial Friend Class Test1
                 Shape4.BackColor = ColorTranslator.FromOle(RGB(255, 223, 223))
                 AnswerCorrect.BackColor = System.Drawing.ColorTranslator.FromOle(VB.RGB(255, 223, 223))
                 AnswerCorrect.Visible = True
-                Question.Rtf = rtfheader & LatinBasicSentence.quest(1) & "\par}"
+                Question.Rtf = rtfheader & LatinBasicSentence.quest(1) & "}"
                 Marking.Visible = True
                 Analysis.Visible = True
                 DisplayComments(Lscore, p)

@@ -122,12 +122,14 @@ Partial Class Test1
             ' The RTF text also counts control words, so its limit for the smaller \fs32 font is
             ' higher than the 80 used for plain text.
             If Len(uans(1)) > 115 Then nstring = "\fs32 "
-            ' rtfheader opens the RTF group, and the "\par}" appended here closes it.
-            AnswerUser.Rtf = rtfheader & nstring & uans(1) & "\par}"
+            ' rtfheader opens the RTF group, and the "}" appended here closes it. The single-line boxes
+            ' take no \par: under Mono it adds an empty second line that stops a partly uncovered box
+            ' redrawing its text.
+            AnswerUser.Rtf = rtfheader & nstring & uans(1) & "}"
         Else
             nstring = ""
             If Len(uans(0)) > 80 Then nstring = "\fs32 "
-            AnswerUser.Rtf = rtfheader & nstring & uans(0) & "\par}"
+            AnswerUser.Rtf = rtfheader & nstring & uans(0) & "}"
         End If
 
     End Sub
@@ -136,10 +138,10 @@ Partial Class Test1
         ToggleAnswers.Click
         ' anscorr alternates between 0 and 1. The column -endhe is 1 when endhe is True.
         If anscorr = Nothing Then
-            AnswerCorrect.Rtf = rtfheader & answer(1, -endhe) & "\par}"
+            AnswerCorrect.Rtf = rtfheader & answer(1, -endhe) & "}"
             anscorr = 1
         Else
-            AnswerCorrect.Rtf = rtfheader & answer(0, -endhe) & "\par}"
+            AnswerCorrect.Rtf = rtfheader & answer(0, -endhe) & "}"
             anscorr = Nothing
         End If
     End Sub
@@ -159,12 +161,12 @@ Partial Class Test1
             SetUp.Show()
         Else
             ' -endhl is 1 when endhl is True, which selects quest(0). Otherwise quest(2) is shown.
-            Question.Rtf = rtfheader & quest(2 - (2 * -endhl)) & "\par}"
+            Question.Rtf = rtfheader & quest(2 - (2 * -endhl)) & "}"
             AnswerUser.Rtf = ""
             Shape4.BackColor = ColorTranslator.FromOle(RGB(255, 255, 255))
             AnswerCorrect.BackColor = ColorTranslator.FromOle(RGB(255, 255, 255))
             AnswerCorrect.Visible = False
-            AnswerCorrect.Rtf = rtfheader & answer(0, -endhe) & "\par}"
+            AnswerCorrect.Rtf = rtfheader & answer(0, -endhe) & "}"
             anscorr = Nothing
             TranslationHint.Visible = False
             Hints0.Visible = False
@@ -248,7 +250,7 @@ Partial Class Test1
                 addTint1 = "\f1\fs28\cf10 (No translation hint available.)"
                 addTint2 = ""
         End Select
-        TranslationHint.Rtf = rtfheader & addTint1 & addTint2 & "\par}"
+        TranslationHint.Rtf = rtfheader & addTint1 & addTint2 & "}"
     End Sub
 
     Private Sub EndHigh_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
@@ -266,7 +268,7 @@ Partial Class Test1
             ' Nothing assigned to a Boolean gives False.
             endhl = Nothing
         End If
-        Question.Rtf = rtfheader & quest(2 - (2 * -endhl)) & "\par}"
+        Question.Rtf = rtfheader & quest(2 - (2 * -endhl)) & "}"
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _

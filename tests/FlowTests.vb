@@ -71,6 +71,23 @@ Public Class FlowTests
         Assert.That(Forms.Test1.Question.Rtf, Does.Not.Contain("\ul"))
     End Sub
 
+    ''' <summary>A dialog closing over the sentence repaints only the part of the box it covered.</summary>
+    <Test>
+    Public Sub TheLatinSentenceIsRedrawnWhenPartOfItsBoxIsUncovered()
+        Dim q = Forms.Test1.Question
+        Dim part As New Rectangle(q.Width \ 2, 0, q.Width \ 2, q.Height)
+        q.Refresh()
+        q.Invalidate(part)
+        q.Update()
+        Using shot As New Bitmap(part.Width, part.Height)
+            Using g = Graphics.FromImage(shot)
+                g.CopyFromScreen(q.PointToScreen(part.Location), Point.Empty, part.Size)
+            End Using
+            Dim drawn = Enumerable.Range(0, part.Width).Any(Function(x) Enumerable.Range(0, part.Height).Any(Function(y) shot.GetPixel(x, y).ToArgb() <> q.BackColor.ToArgb()))
+            Assert.That(drawn, q.Text)
+        End Using
+    End Sub
+
     ''' <summary>Under Mono a modal dialog disables the test form before the window manager's message arrives.</summary>
     <Test>
     Public Sub ADialogOverTheTestDeactivatesIt()
