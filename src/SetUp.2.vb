@@ -225,6 +225,9 @@ Partial Friend Class SetUp
             Else
                 HighScore.Owner = Me
                 HighScore.Show()
+                ' Show activates the form on Windows; a window manager may leave a window kept off the
+                ' taskbar unfocused, so Activated (which loads the scores) would not run.
+                HighScore.Activate()
                 ViewScores.Text = "Hide Scores"
             End If
         Else
