@@ -58,4 +58,21 @@ Friend Module FormEvents
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    Function Said() As String
+        Return Forms.Test1.AnswerUser.Text.Trim().TrimEnd("."c).ToLower()
+    End Function
+
+    ''' <summary>Clicks Test1's answer buttons, keeping each click that builds the given answer further.</summary>
+    Sub BuildAnswer(target As String)
+        target = target.TrimEnd("."c).ToLower()
+        For Each part In {"Subject", "Verb", "Object", "Dative", "Rest"}
+            For Each b In Enumerable.Range(0, 20).SelectMany(Function(i) Forms.Test1.Controls.Find("_" & part & "_" & i, True)).OfType(Of Button)().Where(Function(x) x.Enabled)
+                Dim before = Said()
+                b.PerformClick()
+                If Said().Length > before.Length AndAlso (target & " ").StartsWith(Said() & " ") Then Exit For
+                b.PerformClick()
+            Next
+        Next
+    End Sub
+
 End Module
