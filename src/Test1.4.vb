@@ -519,7 +519,8 @@ Partial Class Test1
         If si < 0 Or vi < 0 Then Exit Sub
 
         singpl(0) = vi = 0 Or vi = 3 Or vi = 5 Or vi = 7 Or vi = 8 Or vi = 9 Or vi = 12 Or vi = 14 Or vi = 16 Or vi = 17
-        singpl(1) = vi = 1 Or vi = 4 Or vi = 5 Or vi = 7 Or vi = 8 Or vi = 10 Or vi = 13 Or vi = 15 Or vi = 16 Or vi = 17
+        ' Verb 0 also stands for the "we / you / they" form when _Verb_1 was emptied as its duplicate.
+        singpl(1) = (vi = 0 And _Verb_1.Text = "") Or vi = 1 Or vi = 4 Or vi = 5 Or vi = 7 Or vi = 8 Or vi = 10 Or vi = 13 Or vi = 15 Or vi = 16 Or vi = 17
         ' Whether verb 5 or verb 6 sets this flag depends on whether _Verb_6 has any text.
         singpl(2) = vi = 2 Or vi = 3 Or (vi = 5 And _Verb_6.Text = "") Or (vi = 6 And Not _Verb_6.Text = "") Or vi = 7 Or vi = 8 Or vi = 11 Or vi = 12 Or vi = 14 Or vi = 16 Or vi = 17
         ' The code stays -1 if no flag matches the subject case.

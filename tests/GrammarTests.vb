@@ -143,6 +143,42 @@ Public Class GrammarTests
     End Sub
 
     ''' <summary>
+    ''' A level 2 test of list 1: a present-tense "we / you / they" verb reads as the "I" form, so its
+    ''' one button stands for both and is marked by the person of the subject.
+    ''' </summary>
+    <Test>
+    Public Sub ThePresentVerbButtonSharedWithIIsMarkedForTheSubjectsPerson()
+        Form.VocabSel.Text = "1"
+        Form.UserName3.Text = "Tester"
+        levelopt = 1 : syn1opt = 6 : syn2opt = 0
+        Form.StartTest.PerformClick()
+        Dim plural = False, person = False, wanted As String
+        For i = 1 To 300
+            If plural And person Then Exit For
+            activateform = True
+            RaiseActivated(Forms.Test1)
+            Dim verb = " " & Forms.Test1._Verb_0.Text & " "
+            If codeq(1, 2, 0) <> 0 Or Not answer(0, 0).Contains(verb) Then Continue For
+            If Not plural And codeq(0, 0, 0) >= 0 And codeq(1, 1, 0) = 7 Then
+                BuildAnswer(answer(0, 0))
+                wanted = "completely correct" : plural = True
+            ElseIf Not person And codeq(0, 0, 0) = -2 And {1, 5, 6, 7}.Contains(codeq(1, 1, 0)) Then
+                ' The answer stops after the verb, so its object is wrong.
+                BuildAnswer(Left(answer(0, 0), InStr(answer(0, 0), verb) + verb.Length - 2))
+                wanted = "You have got the Verb correct" : person = True
+            Else
+                Continue For
+            End If
+            Forms.Test1.OK.PerformClick()
+            Assert.That(Forms.Test1.MarkComments.Text, Does.Contain(wanted), answer(0, 0))
+            Forms.Test1.OK.PerformClick()
+        Next
+        IsExiting = True : Forms.Test1 = Nothing : IsExiting = False
+        Form.Show()
+        Assert.That(plural And person)
+    End Sub
+
+    ''' <summary>
     ''' -ne joins the first word of a part, or the noun after the preposition of a rest part; the
     ''' coloured copy keeps the part's colour and closes its group.
     ''' </summary>
