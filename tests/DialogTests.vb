@@ -28,17 +28,7 @@ Public Class DialogTests
     <TestCase("Next", "MessageQc", "Quit", 7)>
     Public Sub EndTestDoesTheChosenStep(okText As String, dialog As String, button As String, choice As Integer)
         If button = "Quit" And Environment.GetEnvironmentVariable("SL_CHILD") Is Nothing Then
-            Dim runner = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile),
-                                      ".nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe")
-            Dim info As New ProcessStartInfo("mono", """" & runner & """ """ & GetType(DialogTests).Assembly.Location &
-                """ --inprocess --noresult --where ""method == EndTestDoesTheChosenStep""") With
-                {.UseShellExecute = False, .RedirectStandardOutput = True}
-            info.EnvironmentVariables("SL_CHILD") = "1"
-            Using p = Process.Start(info)
-                Dim output = p.StandardOutput.ReadToEndAsync()
-                If Not p.WaitForExit(90000) Then p.Kill()
-                Assert.That(output.Result, Does.Contain("Test Filters").And.Not.Contain("Test Run Summary"))
-            End Using
+            Assert.That(EndedInAChild("EndTestDoesTheChosenStep"))
             Return
         End If
         highf1 = Path.GetTempFileName() : highf2 = Path.GetTempFileName() : highheader = "T"

@@ -58,6 +58,23 @@ Friend Module FormEvents
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Runs the named test again in a child NUnit run (SL_CHILD set), for a path that reaches
+    ''' the program's End: True when the child ended itself within 90 s, before NUnit's summary.</summary>
+    Function EndedInAChild(method As String) As Boolean
+        Dim runner = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile),
+                                     ".nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe")
+        Dim info As New ProcessStartInfo("mono", """" & runner & """ """ & GetType(FormEvents).Assembly.Location &
+            """ --inprocess --noresult --where ""method == " & method & """") With
+            {.UseShellExecute = False, .RedirectStandardOutput = True}
+        info.EnvironmentVariables("SL_CHILD") = "1"
+        Using p = Process.Start(info)
+            Dim output = p.StandardOutput.ReadToEndAsync()
+            Dim ended = p.WaitForExit(90000)
+            If Not ended Then p.Kill()
+            Return ended And output.Result.Contains("Test Filters") And Not output.Result.Contains("Test Run Summary")
+        End Using
+    End Function
+
     Function Said() As String
         Return Forms.Test1.AnswerUser.Text.Trim().TrimEnd("."c).ToLower()
     End Function
