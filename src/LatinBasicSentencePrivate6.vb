@@ -74,12 +74,14 @@ Partial Module LatinBasicSentence
             top10(go, 4) = tx0
             ' This flag marks the new entry for the next call, which clears it.
             top10(go, 5) = "1"
+            ' A file in use is tried again; a missing folder (76) or no permission (70) never
+            ' clears, so it ends the loop and is reported below.
             Do
                 On Error Resume Next
                 Application.DoEvents()
                 Cursor.Current = Cursors.AppStarting
                 F = New StreamWriter(highf1)
-            Loop Until Err.Number < 52 Or Err.Number > 76
+            Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
             Cursor.Current = Cursors.Default
             If Err.Number Then
                 MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)
@@ -129,7 +131,7 @@ Partial Module LatinBasicSentence
                 Application.DoEvents()
                 Cursor.Current = Cursors.AppStarting
                 F = New StreamWriter(highf2)
-            Loop Until Err.Number < 52 Or Err.Number > 76
+            Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
             Cursor.Current = Cursors.Default
             If Err.Number Then
                 MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)
@@ -203,7 +205,7 @@ Partial Module LatinBasicSentence
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             F1 = New StreamWriter(highf1)
-        Loop Until Err.Number < 52 Or Err.Number > 76
+        Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
         Cursor.Current = Cursors.Default
         If Err.Number Then
             MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)
@@ -232,7 +234,7 @@ Partial Module LatinBasicSentence
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             F2 = New StreamWriter(highf2)
-        Loop Until Err.Number < 52 Or Err.Number > 76
+        Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
         Cursor.Current = Cursors.Default
         If Err.Number Then
             MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)
@@ -264,7 +266,7 @@ Partial Module LatinBasicSentence
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             F1 = New StreamReader(highf2)
-        Loop Until Err.Number < 52 Or Err.Number > 76
+        Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
         Cursor.Current = Cursors.Default
         If Err.Number Then
             MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)

@@ -66,6 +66,18 @@ Public Class HighScoreTests
         If Not top250 Then Assert.That(File.ReadAllText(highf2), [Is].EqualTo(before250))
     End Sub
 
+    ''' <summary>A table that cannot be written, here in a missing folder, gives the error and the
+    ''' program's End instead of a retry for ever; End runs in a child run of this test.</summary>
+    <Test>
+    Public Sub AnUnwritableTableEndsTheProgram()
+        If Environment.GetEnvironmentVariable("SL_CHILD") Is Nothing Then
+            Assert.That(EndedInAChild("AnUnwritableTableEndsTheProgram"))
+            Return
+        End If
+        highf1 = Path.Combine(folder, "gone", "H1_t.txt")
+        Finish("Ann", 20, 24, 500, "WellDone")
+    End Sub
+
     ''' <summary>Ann has 25 out of 30, Bob 12 out of 12; both today.</summary>
     <TestCase("none", True, True), TestCase("up to 20", False, True), TestCase("other day", False, False), TestCase("today", True, True)>
     Public Sub FiltersHideAndShowRows(filter As String, ann As Boolean, bob As Boolean)
