@@ -85,7 +85,7 @@ Partial Friend Class SetUp
                 ' p starts counting at 1, so row 0 of word is never filled. Errors name word(p -
                 ' 1, 0), the previous entry, because the current entry may not be parsed yet.
                 p += 1
-                lath = Mid(tei, Len(tei) - 1, 1)
+                lath = VB.Left(VB.Right(tei, 2), 1)
                 'comma is field separator
                 For i = 0 To 7
                     ' The first eight comma-ended fields go into columns 0 to 7. An empty field (a
@@ -108,8 +108,9 @@ Partial Friend Class SetUp
                     FileError(word(p - 1, 0), L, 3) : Exit Do
                 End If
 
-                ' The level must be 1 to 100. vocsize column 0 counts adjectives and adverbs,
-                ' column 1 nouns and column 2 verbs. voclo = 0 means no level has been seen yet.
+                ' The level must be 1 to 100. vocsize column 0 counts verbs, column 1 nouns and
+                ' column 2 prepositions (A, B) and adjectives (d, p, r). voclo = 0 means no level
+                ' has been seen yet.
                 q = Val(word(p, 6))
                 If q < 1 Or q > 100 Or word(p, 6) = "" Then
                     FileError(word(p - 1, 0), L, 4) : Exit Do
@@ -117,9 +118,9 @@ Partial Friend Class SetUp
                     If usererr = False Then
                         If LCase(word(p, 5)) = "n" Then     'this is a noun entry
                             vocsize(q, 1) += 1
-                        ElseIf InStr("abdpr", LCase(word(p, 5))) > 0 And Len(word(p, 5)) = 1 Then     'this is a verb entry
+                        ElseIf InStr("abdpr", LCase(word(p, 5))) > 0 And Len(word(p, 5)) = 1 Then     'this is a preposition or adjective entry
                             vocsize(q, 2) += 1
-                        Else                                        'this is an adjective/adverb entry
+                        Else                                        'this is a verb entry
                             vocsize(q, 0) += 1
                         End If
                         If q < voclo Or voclo = 0 Then voclo = q
@@ -186,7 +187,8 @@ Partial Friend Class SetUp
 
                 '* Read exceptions
                 If VB.Right(word(p, 7), 1) = "x" Or VB.Right(word(p, 7), 1) = "d" Then
-                    tei = vocArrLst(L)
+                    ' A missing exception line after the last entry reads as empty and is refused.
+                    If L < vocArrLst.Count Then tei = vocArrLst(L) Else tei = ""
                     L += 1
                     tei = VB.Trim(tei)
                     If VB.Left(tei, 1) <> "$" Then
@@ -264,7 +266,7 @@ Partial Friend Class SetUp
                         End If
                         k = InStr(word(i, err), "|")
                         If k = 0 Then
-                            Exit For
+                            Continue For
                         End If
                         n = k + 1
                         engh = Mid(word(i, err), n)
@@ -284,10 +286,10 @@ Partial Friend Class SetUp
                                 eoc = False
                                 For m = 1 To p
                                     ' This is a linear search, and the first matching entry wins.
-                                    ' Replace changes every copy of the text in the whole field,
-                                    ' including text before the "|".
+                                    ' Replace changes only the first copy of the text, which is this
+                                    ' item, as the items before it are numbers already.
                                     If word(m, 0) = VB.Left(perh, nc - 1) And Val(word(m, 2)) = Val(VB.Right(perh, 1)) Then
-                                        eoc = True : word(i, err) = Replace(word(i, err), perh, Trim(Str(m)))
+                                        eoc = True : word(i, err) = Replace(word(i, err), perh, Trim(Str(m)), 1, 1)
                                         Exit For
                                     End If
                                 Next

@@ -178,6 +178,12 @@ Public Class GrammarTests
         Assert.That(plural And person)
     End Sub
 
+    ''' <summary>A verb's exception line links the references of its subject list even when its object list has none.</summary>
+    <Test>
+    Public Sub SubjectReferencesAreLinkedBesideAPlainObjectList()
+        Assert.That({word(Row("duc"), 9), word(Row("duc"), 10)}, [Is].EqualTo({"ab", "|" & Row("rex") & "\"}))
+    End Sub
+
     ''' <summary>
     ''' -ne joins the first word of a part, or the noun after the preposition of a rest part; the
     ''' coloured copy keeps the part's colour and closes its group.

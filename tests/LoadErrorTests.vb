@@ -1,12 +1,13 @@
 ''' <summary>
-''' ProcessVocab's checks on a sentence file: an item with fewer than its eight comma-ended parts
-''' is refused with the message that names them.
+''' ProcessVocab's checks on a sentence file: an item with fewer than its eight comma-ended parts,
+''' or a last item whose exception line is missing, is refused with the message that explains it.
 ''' </summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class LoadErrorTests
 
-    <Test>
-    Public Sub AnItemWithTooFewPartsIsRefused()
+    <TestCase("puell,puell,0,girl", "at line 3", "You have omitted one of the 8 parts of an item.")>
+    <TestCase("duc,dux,duct,lead,led,led,1,x,-", "at line 4", "The line following a line with penultimate 'x' must")>
+    Public Sub AFaultyItemIsRefused(item As String, where As String, why As String)
         Dim f = SententiaeLatinae.My.MyProject.Forms.SetUp
         Dim told = ""
         AnswerWhenOpen("MessageE", Sub(m)
@@ -16,8 +17,8 @@ Public Class LoadErrorTests
         ClickWhenOpen("MessageEs", "Contin")
         LatinBasicSentence.nosound = True
         GetType(SetUp).GetMethod("ProcessVocab", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(f, {New ArrayList({"* Sententiae Latinae Data File", "#1 People", "puell,puell,0,girl"})})
-        Assert.That(told, Does.Contain("at line 3").And.Contain("You have omitted one of the 8 parts of an item."))
+            Invoke(f, {New ArrayList({"* Sententiae Latinae Data File", "#1 People", item})})
+        Assert.That(told, Does.Contain(where).And.Contain(why))
         Assert.That(LatinBasicSentence.loaded, [Is].False)
     End Sub
 
