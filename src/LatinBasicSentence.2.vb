@@ -66,6 +66,7 @@ Partial Module LatinBasicSentence
             PresHeNum = -1
             PresPeNum = -1
             adject = -1
+            Found = False
             heshe = "s/he"
 
             PresNNum = -1
@@ -113,7 +114,8 @@ Partial Module LatinBasicSentence
             If Left(word(PresVNum, 3), 3) = "be " Then nopassive = True
             nopersonalpassive = False
             ' The "*" is removed from the shared word table here and restored near the end of the
-            ' attempt. Otherwise later draws of this verb would lose the flag.
+            ' attempt, or before a failed noun draw leaves. Otherwise later draws of this verb would
+            ' lose the flag.
             If Left(word(PresVNum, 2), 1) = "*" Then
                 nopersonalpassive = True
                 word(PresVNum, 2) = Mid(word(PresVNum, 2), 2)
@@ -208,6 +210,8 @@ Partial Module LatinBasicSentence
 
                     If RunNum > 999 Then
                         selecterr = True
+                        ' The passive marker stripped above goes back, as at the end of an attempt.
+                        If nopersonalpassive Then word(PresVNum, 2) = "*" & word(PresVNum, 2)
                         Exit Sub
                     End If
 
@@ -393,8 +397,8 @@ Partial Module LatinBasicSentence
 
             If dativeobject = True Or genitiveobject = True Or ablativeobject = True Then
                 ' Strips the ~, # or % marker from the shared word table for this attempt. The
-                ' matching lines near the end of the attempt put it back, and the two must stay
-                ' paired.
+                ' matching lines near the end of the attempt, and before a failed noun draw leaves,
+                ' put it back, and they must stay paired.
                 word(PresVNum, 0) = Left(word(PresVNum, 0), Len(word(PresVNum, 0)) - 1)
             End If
             PerfPronPassive = False
@@ -559,6 +563,11 @@ Partial Module LatinBasicSentence
                         Loop Until RunNum > 999 Or (LCase(word(PresPNum, 5)) = "n" And InStr(PresNName, word(PresPNum, 7)) > 0)
                         If RunNum > 999 Then
                             selecterr = True
+                            ' The markers stripped above go back, as at the end of an attempt.
+                            If dativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "~"
+                            If genitiveobject Then word(PresVNum, 0) = word(PresVNum, 0) & "#"
+                            If ablativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "%"
+                            If nopersonalpassive Then word(PresVNum, 2) = "*" & word(PresVNum, 2)
                             Exit Sub
                         End If
                     End If
@@ -788,6 +797,11 @@ Partial Module LatinBasicSentence
 
                     If RunNum > 999 Then
                         selecterr = True
+                        ' The markers stripped above go back, as at the end of an attempt.
+                        If dativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "~"
+                        If genitiveobject Then word(PresVNum, 0) = word(PresVNum, 0) & "#"
+                        If ablativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "%"
+                        If nopersonalpassive Then word(PresVNum, 2) = "*" & word(PresVNum, 2)
                         Exit Sub
                     End If
 
@@ -846,7 +860,7 @@ Partial Module LatinBasicSentence
                                 W(2, 0) = NounGrammar.NounStemEnd(8 - (PresIRunNum = 2), 4 + (-6) * (PresIOL2 = True), adject, 1, 3 - (5 * QQ))
                             End If
 
-                            If Right(U(0), 2) = "ae" And Right(sentencepart(3, 0), 2) = "ae" Then
+                            If Right(W(2, 0), 2) = "ae" And Right(sentencepart(3, 0), 2) = "ae" Then
                                 W_EqualNum(2) = True
                             End If
 
@@ -1693,7 +1707,7 @@ Partial Module LatinBasicSentence
                     If sentencepart(1, 1) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf11 " & sentencepart(1, 1) & "} "
                     If sentencepart(2, 2) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf2 " & sentencepart(2, 2) & "} "
                     If sentencepart(3, 2) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf10 " & sentencepart(3, 2) & "} "
-                    If sentencepart(4, 2) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf12 " & sentencepart(4, 2) & "} "
+                    If sentencepart(4, 1) <> "" Then answer(1, 1) = answer(1, 1) & "{\cf12 " & sentencepart(4, 1) & "} "
                     answer(1, 1) = (Left(answer(1, 1), Len(answer(1, 1)) - 1) & ".")
                     For X8N = 0 To 1
                         answer(0, X8N) = Replace(answer(0, X8N), "They ", "")

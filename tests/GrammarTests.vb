@@ -185,6 +185,39 @@ Public Class GrammarTests
     End Sub
 
     ''' <summary>
+    ''' List 3's dative verb has no object nouns, so its draws fail; the verb keeps the dative "~" and
+    ''' the "*" of its supine in the word table for later sentences.
+    ''' </summary>
+    <Test>
+    Public Sub AFailedDrawKeepsTheVerbsMarkers()
+        Dim fave = CShort(Enumerable.Range(1, P).First(Function(i) word(i, 3) = "favour"))
+        Form.VocabSel.Text = "1,3"
+        CallSetUp("CountTestWords")
+        CallSetUp("WordSelInit")
+        levelopt = 1 : syn1opt = 2 : syn2opt = 0 : onlypassive = False
+        For i = 1 To 300
+            SetQuest(1)
+            If selecterr Then Exit For
+        Next
+        Assert.That(selecterr)
+        Assert.That({word(fave, 0), word(fave, 2)}, [Is].EqualTo({"fave~", "*faut"}))
+    End Sub
+
+    ''' <summary>Level 2 sentences of lists 1 and 2 with adjectives: an adjective found in a rejected
+    ''' attempt is not taken into the next one.</summary>
+    <Test>
+    Public Sub AdjectivesAreDrawnAfreshForEachAttempt()
+        Form.VocabSel.Text = "1-2"
+        CallSetUp("CountTestWords")
+        CallSetUp("WordSelInit")
+        levelopt = 2 : syn1opt = 7 : syn2opt = 16 : onlypassive = False
+        For i = 1 To 3000
+            SetQuest(1)
+            Assert.That(selecterr, [Is].False)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' -ne joins the first word of a part, or the noun after the preposition of a rest part; the
     ''' coloured copy keeps the part's colour and closes its group.
     ''' </summary>
