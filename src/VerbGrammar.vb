@@ -30,6 +30,7 @@ Module VerbGrammar
 
     Public Function VerbStemEnd(W As Short, C As Short, pp As Short, tt As Short, mm As Short, vv As Short, N As Boolean, qu As Boolean, hl As Short) As String
         LatinBasicSentence.semidep = False
+        LatinBasicSentence.qprcode = LatinBasicSentence.qcode
         LatinBasicSentence.qcode = ""
         LatinBasicSentence.pars(3) = vv
         LatinBasicSentence.pars(2) = mm
@@ -57,7 +58,6 @@ Module VerbGrammar
         ' An English entry whose extra words are exactly " not" is already negative, so N is
         ' dropped to avoid a double negative.
         If N And LatinBasicSentence.prep = " not" Then N = False
-        LatinBasicSentence.qprcode = LatinBasicSentence.qcode
         ' qcode is the four pars values as digits, so pars 2, 3, 0, 1 gives "2301". Str puts a
         ' space before a non-negative number, and Trim removes it.
         For i As Short = 0 To 3
@@ -330,7 +330,7 @@ Module VerbGrammar
         If LatinBasicSentence.pars(3) = 0 And LatinBasicSentence.pars(1) >= 3 Then LatinBasicSentence.lat(0) = LatinBasicSentence.voc(1)
         If (LatinBasicSentence.pars(3) >= 1 Or LatinBasicSentence.pars(3) = 0 And LatinBasicSentence.semidep) And LatinBasicSentence.pars(1) >= 3 Or LatinBasicSentence.pars(1) = 1 And (LatinBasicSentence.pars(2) = 3 Or LatinBasicSentence.pars(2) = 4) Then
             LatinBasicSentence.lat(0) = LatinBasicSentence.voc(2)
-            If Left(LatinBasicSentence.voc(2), 1) = "*" Then LatinBasicSentence.lat(2) = Mid(LatinBasicSentence.lat(2), 2)
+            If Left(LatinBasicSentence.voc(2), 1) = "*" Then LatinBasicSentence.lat(0) = Mid(LatinBasicSentence.lat(0), 2)
         End If
         ' Passive present-system forms of a "faci" stem use "fi". facioP then selects active
         ' endings and the "fieri"-type infinitive.
@@ -882,7 +882,7 @@ Module VerbGrammar
                 Exit Sub
             End If
         End If
-        If LatinBasicSentence.moodopt And 1 And (LatinBasicSentence.voicopt And 2 Or LatinBasicSentence.voicopt And 4) And (LatinBasicSentence.tensopt And 3) = 3 And LatinBasicSentence.pars(2) = 0 And LatinBasicSentence.pars(3) >= 1 And LatinBasicSentence.pars(1) <= 1 And LatinBasicSentence.pars(0) = 1 And C = 2 Then
+        If (LatinBasicSentence.moodopt And 1) = 1 And (LatinBasicSentence.voicopt And 2 Or LatinBasicSentence.voicopt And 4) <> 0 And (LatinBasicSentence.tensopt And 3) = 3 And LatinBasicSentence.pars(2) = 0 And LatinBasicSentence.pars(3) >= 1 And LatinBasicSentence.pars(1) <= 1 And LatinBasicSentence.pars(0) = 1 And C = 2 Then
             If LatinBasicSentence.pars(1) = 0 Then LatinBasicSentence.latq &= " (Pres.)"
             If LatinBasicSentence.pars(1) = 1 Then LatinBasicSentence.latq &= " (Fut.)"
         ElseIf (LatinBasicSentence.moodopt And 12) = 12 And (LatinBasicSentence.pars(2) = 2 And LatinBasicSentence.pars(3) = 1 And LatinBasicSentence.pars(0) = 8 Or LatinBasicSentence.pars(2) = 3 And LatinBasicSentence.pars(3) = 0) And LatinBasicSentence.pars(1) = 0 Then

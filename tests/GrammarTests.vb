@@ -123,6 +123,7 @@ Public Class GrammarTests
     <TestCase("reg 7 1 0 1 - regentur||they will be ruled")>
     <TestCase("ama 2 3 0 1 - amatus est||he was loved")>
     <TestCase("ama 3 3 0 1 - amata est||she was loved")>
+    <TestCase("fave~ 2 3 0 1 - fautus est||he was favoured")>
     <TestCase("horta 2 0 0 2 - hortatur||he encourages")>
     <TestCase("ama 8 0 3 0 - amare||to love")>
     <TestCase("sum 2 0 0 0 - est||he is")>
@@ -215,6 +216,18 @@ Public Class GrammarTests
             SetQuest(1)
             Assert.That(selecterr, [Is].False)
         Next
+    End Sub
+
+    ''' <summary>With the indicative, the passive and both present and future offered, a third conjugation
+    ''' "you (s)" passive present, which reads as the future too, is tagged.</summary>
+    <Test>
+    Public Sub ALatinFormOfTwoTensesIsTagged()
+        moodopt = 1 : voicopt = 2 : tensopt = 3
+        Try
+            Assert.That(VerbGrammar.VerbStemEnd(Row("reg"), VerbGrammar.FindConjugation(Row("reg")), 1, 0, 0, 1, False, False, 1), Does.StartWith("regeris (Pres.)||"))
+        Finally
+            moodopt = 0 : voicopt = 0 : tensopt = 0
+        End Try
     End Sub
 
     ''' <summary>
