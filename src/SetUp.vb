@@ -97,8 +97,9 @@ Partial Friend Class SetUp
 
     End Sub
     Private Sub DemoOptionsSet()
-        ' Sound is muted while _NumQSel_0 is checked in code, so its handler plays no click. Sound
-        ' is switched back on at the end, whatever it was before.
+        ' Sound is muted while _NumQSel_0 is checked in code, so its handler plays no click. The
+        ' user's sound setting is put back at the end.
+        Dim soundoff As Boolean = LatinBasicSentence.nosound
         LatinBasicSentence.nosound = True
         _NumQSel_1.Enabled = False
         _NumQSel_2.Enabled = False
@@ -117,7 +118,7 @@ Partial Friend Class SetUp
 
         _TimeSel_1.Enabled = False
         _TimeSel_2.Enabled = False
-        LatinBasicSentence.nosound = False
+        LatinBasicSentence.nosound = soundoff
 
     End Sub
     Private Sub SetUp_FormClosing _
@@ -194,7 +195,7 @@ Partial Friend Class SetUp
         _SynSel2_2.CheckState = CheckState.Checked
         ' 4 = 2 ^ 2, the bit of _SynSel2_2, the only SynSel2 box left checked.
         LatinBasicSentence.syn2opt = 4
-        LatinBasicSentence.numsynsel = 3
+        LatinBasicSentence.numsynsel = 4
 
         ' sentence options
         LatinBasicSentence.levelopt = 2
@@ -385,7 +386,7 @@ Partial Friend Class SetUp
             ' syn1opt holds one bit per SynSel1 box, worth 2 ^ index: indexes 0, 1 and 2 give 1, 2
             ' and 4. Unchecking all three from 7 leaves 0. The power is a Double, hence CShort.
             LatinBasicSentence.syn1opt = CShort(LatinBasicSentence.syn1opt - 2 ^ indx)
-            ' numsynsel moves by one per toggle in either group, starting from the 3 set in
+            ' numsynsel moves by one per toggle in either group, starting from the 4 set in
             ' InitializeSetUp.
             LatinBasicSentence.numsynsel = CShort(LatinBasicSentence.numsynsel - 1)
         Else
