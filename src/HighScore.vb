@@ -174,7 +174,7 @@ Friend Class HighScore
 			If Microsoft.VisualBasic.Left(line, 8) = "Updated " Then heading = PrintHeading()
 			' And binds tighter than Or, so this reads "line Is Nothing Or (both InStr tests And
 			' count >= 16)". Reaching end of file always ends the print run.
-			If line Is Nothing Or InStr(line, " Sententiae Latinae ") And InStr(line, " 0/0") And count >= 16 Then
+			If line Is Nothing Or InStr(line, " Sententiae Latinae ") > 0 And InStr(line, " 0/0") > 0 And count >= 16 Then
 				lastdone = True
 				Exit Do
 			End If

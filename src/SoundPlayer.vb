@@ -76,9 +76,9 @@ Module SoundPlayer
         Dim tempax As Integer
         Dim shortpath1 As String = Space(Len(longpath))
         tempax = GetShortPathName(longpath, shortpath1, Len(shortpath1))
-        ' A return larger than the buffer means the buffer was too small, so the long path is
-        ' used.
-        If tempax > Len(longpath) Then 'getshortpathname failed
+        ' A return larger than the buffer means the buffer was too small, and 0 that the call
+        ' failed, so the long path is used.
+        If tempax > Len(longpath) Or tempax = 0 Then 'getshortpathname failed
             ConvertToShortPath = longpath
         Else
             ConvertToShortPath = Left(shortpath1, tempax)
