@@ -23,6 +23,13 @@ Public Class GrammarTests
         GetType(SententiaeLatinae.SetUp).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, Nothing)
     End Sub
 
+    ''' <summary>Selects the lists as the Vocabularies box does before a test.</summary>
+    Private Shared Sub SelectLists(lists As String)
+        Form.VocabSel.Text = lists
+        CallSetUp("CountTestWords")
+        CallSetUp("WordSelInit")
+    End Sub
+
     ''' <summary>
     ''' As a full user would: Load Sentence File, then the file name typed into the file dialog.
     ''' </summary>
@@ -58,9 +65,7 @@ Public Class GrammarTests
             "dominos masters,puer boy,pueri boys,puerum boy,pueros boys,rex king,reges kings,regem king,templum temple," &
             "templa temples,nomen name,nomina names,amat loves,amant love,monet warns,monent warn,regit rules," &
             "regunt rule,audit hears,audiunt hear,capit captures,capiunt capture", ",").ToDictionary(Function(s) Split(s)(0), Function(s) Split(s)(1))
-        Form.VocabSel.Text = "1"
-        CallSetUp("CountTestWords")
-        CallSetUp("WordSelInit")
+        SelectLists("1")
         levelopt = 1 : syn1opt = 2 : syn2opt = 0 : onlypassive = False
         For i = 1 To 30
             SetQuest(qq)
@@ -192,9 +197,7 @@ Public Class GrammarTests
     <Test>
     Public Sub AFailedDrawKeepsTheVerbsMarkers()
         Dim fave = CShort(Enumerable.Range(1, P).First(Function(i) word(i, 3) = "favour"))
-        Form.VocabSel.Text = "1,3"
-        CallSetUp("CountTestWords")
-        CallSetUp("WordSelInit")
+        SelectLists("1,3")
         levelopt = 1 : syn1opt = 2 : syn2opt = 0 : onlypassive = False
         For i = 1 To 300
             SetQuest(1)
@@ -208,9 +211,7 @@ Public Class GrammarTests
     ''' attempt is not taken into the next one.</summary>
     <Test>
     Public Sub AdjectivesAreDrawnAfreshForEachAttempt()
-        Form.VocabSel.Text = "1-2"
-        CallSetUp("CountTestWords")
-        CallSetUp("WordSelInit")
+        SelectLists("1-2")
         levelopt = 2 : syn1opt = 7 : syn2opt = 16 : onlypassive = False
         For i = 1 To 3000
             SetQuest(1)
