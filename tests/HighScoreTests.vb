@@ -7,15 +7,9 @@ Public Class HighScoreTests
 
     Private folder As String
 
-    Private ReadOnly Property Scores As HighScore
-        Get
-            Return SententiaeLatinae.My.MyProject.Forms.HighScore
-        End Get
-    End Property
-
     <SetUp>
     Public Sub UseEmptyTables()
-        SententiaeLatinae.My.MyProject.Forms.HighScore = Nothing
+        Forms.HighScore = Nothing
         folder = Path.Combine(Path.GetTempPath(), "hs" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         highf1 = Path.Combine(folder, "H1_t.txt")
@@ -28,7 +22,7 @@ Public Class HighScoreTests
 
     <TearDown>
     Public Sub RemoveTables()
-        SententiaeLatinae.My.MyProject.Forms.HighScore = Nothing
+        Forms.HighScore = Nothing
         Directory.Delete(folder, True)
     End Sub
 
@@ -83,30 +77,30 @@ Public Class HighScoreTests
     Public Sub FiltersHideAndShowRows(filter As String, ann As Boolean, bob As Boolean)
         Finish("Ann", 25, 30, 500, "WellDone")
         Finish("Bob", 12, 12, 300, "WellDone")
-        Scores.Show()
-        RaiseActivated(Scores)
+        Forms.HighScore.Show()
+        RaiseActivated(Forms.HighScore)
         Select Case filter
-            Case "up to 20" : Scores.Under20Q.CheckState = CheckState.Checked
+            Case "up to 20" : Forms.HighScore.Under20Q.CheckState = CheckState.Checked
             Case "other day", "today"
-                Scores.DateOnly.Checked = True
-                Scores.DateOnly.Value = If(filter = "today", Today, Today.AddDays(-1))
+                Forms.HighScore.DateOnly.Checked = True
+                Forms.HighScore.DateOnly.Value = If(filter = "today", Today, Today.AddDays(-1))
         End Select
-        Assert.That(Scores._UserName_0.Visible And Scores.TopTotals.Text.Contains("Ann"), [Is].EqualTo(ann))
-        Assert.That(Scores._UserName_1.Visible And Scores.TopTotals.Text.Contains("Bob"), [Is].EqualTo(bob))
-        Assert.That(Scores._UserName_2.Visible, [Is].EqualTo(filter = "none" Or filter = "today"))
+        Assert.That(Forms.HighScore._UserName_0.Visible And Forms.HighScore.TopTotals.Text.Contains("Ann"), [Is].EqualTo(ann))
+        Assert.That(Forms.HighScore._UserName_1.Visible And Forms.HighScore.TopTotals.Text.Contains("Bob"), [Is].EqualTo(bob))
+        Assert.That(Forms.HighScore._UserName_2.Visible, [Is].EqualTo(filter = "none" Or filter = "today"))
     End Sub
 
     <TestCase("Clear10"), TestCase("Clear250")>
     Public Sub ClearEmptiesATable(button As String)
         Finish("Ann", 25, 30, 500, "WellDone")
-        Scores.Show()
-        RaiseActivated(Scores)
+        Forms.HighScore.Show()
+        RaiseActivated(Forms.HighScore)
         ClickWhenOpen("MessageQs", "Yes")
-        CType(Scores.Controls(button), Button).PerformClick()
+        CType(Forms.HighScore.Controls(button), Button).PerformClick()
         Dim table = If(button = "Clear10", highf1, highf2)
         Assert.That(File.ReadAllText(table), Does.Not.Contain("Ann"))
         Assert.That(File.ReadAllText(If(button = "Clear10", highf2, highf1)), Does.Contain("Ann"))
-        Assert.That(Scores.Controls(button).Enabled, [Is].False)
+        Assert.That(Forms.HighScore.Controls(button).Enabled, [Is].False)
     End Sub
 
     ''' <summary>The network version takes the login in the format of Files\NameFormat.txt and the passwords from Files\Password.txt.</summary>
