@@ -6,7 +6,7 @@ Partial Module LatinBasicSentence
     ''' </summary>
     Sub DisplayQuest(WS As Short, WV As Short, WO As Short, WI As Short,
            WR As Short, vcat As String, prepos As String, nopassive As Boolean)
-        Dim ncomp, n, l, conj, store, me2 As Short
+        Dim ncomp, n, l, conj, store, m As Short
         Dim nounplural, noundef, nounO, nounD As String
         Dim nounarray(1) As String
         Dim buttona, buttonb, buttonc, buttond, buttone, buttonf As Button
@@ -48,11 +48,11 @@ Partial Module LatinBasicSentence
                     ' Each pass swaps two different positions. The loop ends only because ncomp is
                     ' at least 2 here.
                     Do
-                        me2 = Int(Rnd() * (ncomp + 1))
+                        m = Int(Rnd() * (ncomp + 1))
                         n = Int(Rnd() * (ncomp + 1))
-                    Loop While me2 = n
-                    store = noundisplay(me2)
-                    noundisplay(me2) = noundisplay(n)
+                    Loop While m = n
+                    store = noundisplay(m)
+                    noundisplay(m) = noundisplay(n)
                     noundisplay(n) = store
                 Next
         End Select
@@ -60,10 +60,10 @@ Partial Module LatinBasicSentence
         For l = 0 To 7
             ' Find(...)(0) throws if no button has this name, so the form must have every numbered
             ' button these loops reach.
-            buttona = CType(Test1.Controls.Find(("_Subject_" & l), True)(0), Button)
-            buttonb = CType(Test1.Controls.Find(("_Object_" & l), True)(0), Button)
-            buttonc = CType(Test1.Controls.Find(("_Dative_" & l), True)(0), Button)
-            buttond = CType(Test1.Controls.Find(("_Rest_" & l), True)(0), Button)
+            buttona = CType(Test1.Controls.Find("_Subject_" & l, True)(0), Button)
+            buttonb = CType(Test1.Controls.Find("_Object_" & l, True)(0), Button)
+            buttonc = CType(Test1.Controls.Find("_Dative_" & l, True)(0), Button)
+            buttond = CType(Test1.Controls.Find("_Rest_" & l, True)(0), Button)
             buttona.Text = ""
             buttonb.Text = ""
             buttonc.Text = ""
@@ -71,10 +71,10 @@ Partial Module LatinBasicSentence
         Next
         're-activate the quest text boxes
         For l = 0 To 14
-            buttona = CType(Test1.Controls.Find(("_Subject_" & l), True)(0), Button)
-            buttonb = CType(Test1.Controls.Find(("_Object_" & l), True)(0), Button)
-            buttonc = CType(Test1.Controls.Find(("_Dative_" & l), True)(0), Button)
-            buttond = CType(Test1.Controls.Find(("_Rest_" & l), True)(0), Button)
+            buttona = CType(Test1.Controls.Find("_Subject_" & l, True)(0), Button)
+            buttonb = CType(Test1.Controls.Find("_Object_" & l, True)(0), Button)
+            buttonc = CType(Test1.Controls.Find("_Dative_" & l, True)(0), Button)
+            buttond = CType(Test1.Controls.Find("_Rest_" & l, True)(0), Button)
             buttona.Enabled = True
             buttonb.Enabled = True
             buttonc.Enabled = True
@@ -84,10 +84,10 @@ Partial Module LatinBasicSentence
         For l = 0 To ncomp
             ' Each noun uses two button indexes: singular at l*2 and plural at l*2+1. Up to four
             ' nouns fill indexes 0 to 7.
-            buttona = CType(Test1.Controls.Find(("_Subject_" & l * 2), True)(0), Button)
-            buttonb = CType(Test1.Controls.Find(("_Object_" & l * 2), True)(0), Button)
-            buttonc = CType(Test1.Controls.Find(("_Dative_" & l * 2), True)(0), Button)
-            buttond = CType(Test1.Controls.Find(("_Rest_" & l * 2), True)(0), Button)
+            buttona = CType(Test1.Controls.Find("_Subject_" & l * 2, True)(0), Button)
+            buttonb = CType(Test1.Controls.Find("_Object_" & l * 2, True)(0), Button)
+            buttonc = CType(Test1.Controls.Find("_Dative_" & l * 2, True)(0), Button)
+            buttond = CType(Test1.Controls.Find("_Rest_" & l * 2, True)(0), Button)
             'find the english translated word for the noun
             noundef = word(noundisplay(l), 3)
             'add "the" if the personal noun is not in subject case
@@ -119,10 +119,10 @@ Partial Module LatinBasicSentence
                 ' "friends".
                 nounD = Mid(nounplural, 5)
             End If
-            buttona = CType(Test1.Controls.Find(("_Subject_" & l * 2 + 1), True)(0), Button)
-            buttonb = CType(Test1.Controls.Find(("_Object_" & l * 2 + 1), True)(0), Button)
-            buttonc = CType(Test1.Controls.Find(("_Dative_" & l * 2 + 1), True)(0), Button)
-            buttond = CType(Test1.Controls.Find(("_Rest_" & l * 2 + 1), True)(0), Button)
+            buttona = CType(Test1.Controls.Find("_Subject_" & l * 2 + 1, True)(0), Button)
+            buttonb = CType(Test1.Controls.Find("_Object_" & l * 2 + 1, True)(0), Button)
+            buttonc = CType(Test1.Controls.Find("_Dative_" & l * 2 + 1, True)(0), Button)
+            buttond = CType(Test1.Controls.Find("_Rest_" & l * 2 + 1, True)(0), Button)
             buttona.Text = nounplural
             buttonb.Text = nounplural
             If nounD <> nounplural Then buttonb.Text = nounD
@@ -136,10 +136,10 @@ Partial Module LatinBasicSentence
         Next
         'any buttons with no text are disabled
         For l = 0 To 14
-            buttona = CType(Test1.Controls.Find(("_Subject_" & l), True)(0), Button)
-            buttonb = CType(Test1.Controls.Find(("_Object_" & l), True)(0), Button)
-            buttonc = CType(Test1.Controls.Find(("_Dative_" & l), True)(0), Button)
-            buttond = CType(Test1.Controls.Find(("_Rest_" & l), True)(0), Button)
+            buttona = CType(Test1.Controls.Find("_Subject_" & l, True)(0), Button)
+            buttonb = CType(Test1.Controls.Find("_Object_" & l, True)(0), Button)
+            buttonc = CType(Test1.Controls.Find("_Dative_" & l, True)(0), Button)
+            buttond = CType(Test1.Controls.Find("_Rest_" & l, True)(0), Button)
             If buttona.Text = "" Or buttona.Text = "-" Then buttona.Enabled = False
             If buttonb.Text = "" Or buttonb.Text = "-" Then buttonb.Enabled = False
             ' Dative choices are only offered from level 3 up, whatever their text.
@@ -151,12 +151,12 @@ Partial Module LatinBasicSentence
         ' and disabled.
         If adject = -1 Then
             For l = 0 To 4
-                buttone = CType(Test1.Controls.Find(("_Adjective_" & l), True)(0), Button)
+                buttone = CType(Test1.Controls.Find("_Adjective_" & l, True)(0), Button)
                 buttone.Text = ""
                 buttone.Enabled = False
             Next
         Else
-            buttone = CType(Test1.Controls.Find(("_Adjective_0"), True)(0), Button)
+            buttone = CType(Test1.Controls.Find("_Adjective_0", True)(0), Button)
             buttone.Text = word(adject, 3)
             ' One label covers both numbers, so demonstratives show the singular and plural
             ' together.
@@ -164,7 +164,7 @@ Partial Module LatinBasicSentence
             If word(adject, 3) = "that" Then buttone.Text = "that / those"
             buttone.Enabled = True
             For l = 2 To 4
-                buttone = CType(Test1.Controls.Find(("_Adjective_" & l), True)(0), Button)
+                buttone = CType(Test1.Controls.Find("_Adjective_" & l, True)(0), Button)
                 buttone.Text = word(adject, 3)
                 If word(adject, 3) = "this" Then buttone.Text = "this / these"
                 If word(adject, 3) = "that" Then buttone.Text = "that / those"
@@ -175,7 +175,7 @@ Partial Module LatinBasicSentence
         End If
         'find the conjugation
         For l = 0 To 19
-            buttonf = CType(Test1.Controls.Find(("_Verb_" & l), True)(0), Button)
+            buttonf = CType(Test1.Controls.Find("_Verb_" & l, True)(0), Button)
             buttonf.Text = ""
             buttonf.Enabled = True
             ' The font is reset to size 10 on every call because the long-text checks below only
@@ -185,7 +185,7 @@ Partial Module LatinBasicSentence
         conj = FindConjugation(WV)
         'NOTE In the following VerbStemEnd function calls the last but one argument is a 1
         'This suppress an optional statement on the personal verb. E.g. he / she will be there
-        'Replace this with He "will be" there. I.e. don¹t include the he / she bit
+        'Replace this with He "will be" there. I.e. don't include the he / she bit
         'If we put F T T in the last 3 booleans we end up with the English translation
         noundef = VerbStemEnd(WV, conj, 0, 0, 0, 0, neg, False, 1)
         ' Only the text after "||" is used. Mid(...,3) then drops two more characters and
@@ -317,17 +317,17 @@ Partial Module LatinBasicSentence
         'if a low level remove the unwanted verb forms
         If levelopt < 4 Then
             For l = 7 To 8
-                buttonf = CType(Test1.Controls.Find(("_Verb_" & l), True)(0), Button)
+                buttonf = CType(Test1.Controls.Find("_Verb_" & l, True)(0), Button)
                 buttonf.Text = ""
-                buttonf = CType(Test1.Controls.Find(("_Verb_" & l + 9), True)(0), Button)
+                buttonf = CType(Test1.Controls.Find("_Verb_" & l + 9, True)(0), Button)
                 buttonf.Text = ""
             Next
         End If
         If levelopt < 2 Then
             For l = 3 To 6
-                buttonf = CType(Test1.Controls.Find(("_Verb_" & l), True)(0), Button)
+                buttonf = CType(Test1.Controls.Find("_Verb_" & l, True)(0), Button)
                 buttonf.Text = ""
-                buttonf = CType(Test1.Controls.Find(("_Verb_" & l + 9), True)(0), Button)
+                buttonf = CType(Test1.Controls.Find("_Verb_" & l + 9, True)(0), Button)
                 buttonf.Text = ""
             Next
         End If
@@ -336,7 +336,7 @@ Partial Module LatinBasicSentence
         If Test1._Verb_0.Text = Test1._Verb_1.Text Then Test1._Verb_1.Text = ""
         'from the verb buttons made available remove those with no text
         For l = 0 To 19
-            buttonf = CType(Test1.Controls.Find(("_Verb_" & l), True)(0), Button)
+            buttonf = CType(Test1.Controls.Find("_Verb_" & l, True)(0), Button)
             If buttonf.Text = "" Then buttonf.Enabled = False
         Next
     End Sub

@@ -396,14 +396,13 @@ Partial Module LatinBasicSentence
             My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK05, AudioPlayMode.Background)
         End If
         Dim i As Short
-        Dim LcU As String = vbCr
         messages(0) = "The full version of " + Chr(39) + "Sententiae Latinae" + Chr(39) + " is similar to the demo " + _
                 "but permits use of any number of sentence data files of up to 1000 items each (examples included); " + _
-                "it also unlocks options disabled in the demo." + LcU + _
+                "it also unlocks options disabled in the demo." + vbCr + _
                 "Please contact me via my website, www.author-site.example, if you would like me to email you the additional files it requires " + _
                 "in return for a small (UK £5) contribution to my operating costs via PayPal."
-        messages(1) = "For further information on Sententiae Latinae," + LcU + "please see the " + Chr(39) + "Windows programs" + _
-        Chr(39) + " page at" + LcU + "www.author-site.example."
+        messages(1) = "For further information on Sententiae Latinae," + vbCr + "please see the " + Chr(39) + "Windows programs" + _
+        Chr(39) + " page at" + vbCr + "www.author-site.example."
         For i = 0 To 8
             ' Controls.Find searches nested containers too. Labels 0 to 8 take messages 0 to 8 by
             ' index.

@@ -25,7 +25,7 @@ Partial Module LatinBasicSentence
         Dim PrepChange As String
         Dim PresIONum, PresVNum, PresNNum, PresPNum, PresADNum, PresPVerb, X7, X8, PresVerbT2, PresDFlag, X1 As Short
         Dim X7N, X8N, X9N, X4, RunNum, LoopCount As Short
-        Dim Chin As String
+        Dim subjectSpace As String
         Dim Participle(2) As String
         Dim VerbRuns(1) As Boolean
 
@@ -1677,12 +1677,12 @@ Partial Module LatinBasicSentence
                 ' The trailing space becomes the full stop.
                 answer(0, 0) = Left(answer(0, 0), Len(answer(0, 0)) - 1) & "."
 
-                Chin = "\~"
+                subjectSpace = "\~"
                 If V(1) <> "" Then
                     answer(0, 1) = "{\cf11 " & V(1) & "} "
-                    Chin = " "
+                    subjectSpace = " "
                 End If
-                If sentencepart(0, 1) <> "" Then answer(0, 1) = answer(0, 1) & "{\cf6" & Chin & sentencepart(0, 1) & "} "
+                If sentencepart(0, 1) <> "" Then answer(0, 1) = answer(0, 1) & "{\cf6" & subjectSpace & sentencepart(0, 1) & "} "
                 If sentencepart(1, 1) <> "" Then answer(0, 1) = answer(0, 1) & "{\cf11 " & sentencepart(1, 1) & "} "
                 If sentencepart(2, 1) <> "" Then answer(0, 1) = answer(0, 1) & "{\cf2 " & sentencepart(2, 1) & "} "
                 If sentencepart(3, 1) <> "" Then answer(0, 1) = answer(0, 1) & "{\cf10 " & sentencepart(3, 1) & "} "

@@ -7,7 +7,6 @@ Partial Module LatinBasicSentence
     '****************************************************************
     Sub ShowScore(ByVal N As Short, ByVal S As Short, ByVal A As Short, ByRef Test1 As Object)
         'N=0 for current, N=1 for last score, N=2 does not print score, A=total asked
-        Dim j As Short
         Dim percent As Short
         Dim ratingcolor As Color
         Dim scorepercent As String
@@ -60,7 +59,6 @@ Partial Module LatinBasicSentence
     '****************************************************************
     Sub LoadedInfo(ByVal N As Short)
         Dim avocab As String
-        Dim j As Short
         If Test1.Visible = False Then Exit Sub
         avocab = vocabselec
         If Len(avocab) > 27 Then
@@ -166,11 +164,10 @@ Partial Module LatinBasicSentence
     End Sub
     '****************************************************************
     Function QuitApp(ByVal N As Short) As Boolean
-        Dim message As String
         QuitApp = False
         MessageQs.UserMInfo.Text = "Do you really want to quit?"
         MessageQs.ShowDialog()
-        If querychoice = 6 Then
+        If querychoice = vbYes Then
             StopMidi()
             QuitApp = True
         End If
@@ -181,8 +178,6 @@ Partial Module LatinBasicSentence
         Dim message1 As String
         Dim message2 As String
         Dim message3 As String
-        Dim q As Short
-        Dim maxq As Short
         If Test1.OK.Text <> "Next" Then
             message = "You must answer the current question before" + _
               " you can end this test." + vbCr
@@ -209,14 +204,14 @@ Partial Module LatinBasicSentence
         message3 = "Click 'Quit' to close down 'Sententiae Latinae'."
         MessageQc.UserMInfo.Text = message1 + message2 + message3
         MessageQc.ShowDialog()
-        If querychoice = 2 Then
+        If querychoice = vbCancel Then
             Test1.OK.Focus()
             Exit Sub
         End If
         TestOver(N, 2)
         StopMidi()
         StopMidi()
-        If querychoice = 7 Then
+        If querychoice = vbNo Then
             IsExiting = True
             If Application.MessageLoop Then
                 Application.Exit()
@@ -224,7 +219,7 @@ Partial Module LatinBasicSentence
                 End
             End If
         End If
-        If querychoice = 6 Then
+        If querychoice = vbYes Then
             ShowScore(0, score, asked, Test1)
             Test1.Hide()
             SetUp.Show()
@@ -232,7 +227,6 @@ Partial Module LatinBasicSentence
     End Sub
     '****************************************************************
     Sub TestOver(ByVal N As Short, ByVal A As Short)
-        Dim message As String
         Dim message1 As String
         Dim message3 As String
         message1 = vbCr + "Press 'OK' to return to the setup panel."

@@ -122,7 +122,7 @@ Partial Module LatinBasicSentence
         For x = 1 To wordsel(0)
             If wordsel(x) = N Then check = True : Exit For
         Next x
-        If check Then Return True Else Return False
+        Return check
 
     End Function
     '----------------------------------------------------------------------------------------------------
@@ -132,7 +132,7 @@ Partial Module LatinBasicSentence
         Array.Clear(nounadjlist, 0, nounadjlist.Length)
         AdjCatList = ""
         If word(adj, 9) <> "" Then
-            Dim bar, cnstr, diclst As Short
+            Dim bar, count, nounNum As Short
             Dim tempstr As String
 
             bar = InStr(word(adj, 9), "|")
@@ -140,22 +140,22 @@ Partial Module LatinBasicSentence
             If bar > 1 Then AdjCatList = Left(word(adj, 9), bar - 1)
             tempstr = Mid(word(adj, 9), bar + 1)
             If tempstr <> "" Then
-                cnstr = 0
+                count = 0
                 Do
                     ' Only numbers ending in a backslash are read. "ab|12\30\" with only 30
                     ' selected gives nounadjlist {1, 30} and returns "ab$".
                     bar = InStr(tempstr, "\")
                     If bar > 0 Then
-                        diclst = Val(Left(tempstr, bar - 1))
-                        If NounAdjListCheck(diclst) = True Then
-                            cnstr = cnstr + 1
-                            nounadjlist(cnstr) = diclst
+                        nounNum = Val(Left(tempstr, bar - 1))
+                        If NounAdjListCheck(nounNum) = True Then
+                            count = count + 1
+                            nounadjlist(count) = nounNum
                         End If
                         tempstr = Mid(tempstr, bar + 1)
                     End If
                 Loop Until bar = 0
-                nounadjlist(0) = cnstr
-                If cnstr >= 1 Then AdjCatList = AdjCatList & "$"
+                nounadjlist(0) = count
+                If count >= 1 Then AdjCatList = AdjCatList & "$"
             End If
         End If
 
@@ -180,7 +180,7 @@ Partial Module LatinBasicSentence
                 Next z
             End If
         End If
-        If match Then Return True Else Return False
+        Return match
 
     End Function
     '----------------------------------------------------------------------------------------------------

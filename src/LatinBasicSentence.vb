@@ -37,7 +37,7 @@ Module LatinBasicSentence
         ' counts as existing if any file matches. By default it skips hidden and system files and
         ' folders. It also restarts the search that a later Dir call without arguments would
         ' continue.
-        Return IIf(Dir(sFileName) <> "", True, False)
+        Return Dir(sFileName) <> ""
 
     End Function
 

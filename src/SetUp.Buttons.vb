@@ -246,8 +246,8 @@ Partial Friend Class SetUp
         Dim cline, derror As String
         Dim mylist As New ArrayList
         Dim theDialog As OpenFileDialog = New OpenFileDialog()
-        Dim Scentpath As String = My.Application.Info.DirectoryPath
-        fileP = Scentpath & "\Sentences\Demo List 1.txt"
+        Dim appPath As String = My.Application.Info.DirectoryPath
+        fileP = appPath & "\Sentences\Demo List 1.txt"
         ' A userstatus 0 user never sees the dialog; only the demo file path set above is used,
         ' and only if it exists.
         If userstatus = 0 And FileExist(fileP) = False Then
@@ -261,7 +261,7 @@ Partial Friend Class SetUp
         Else
             If userstatus > 0 Then
                 theDialog.Title = "Please Select a File"
-                theDialog.InitialDirectory = Scentpath & "\Vocabs\"
+                theDialog.InitialDirectory = appPath & "\Vocabs\"
                 theDialog.Filter = "Text Files (*.txt)|*.txt"
                 ' With a cancelled dialog fileP stays empty, so nothing is loaded and View Scores
                 ' stays blocked.

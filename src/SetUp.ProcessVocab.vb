@@ -21,7 +21,7 @@ Partial Friend Class SetUp
 
         Dim i, j, k, m, n As Short
         Dim maxsize As Short = 1000
-        Dim tei As String
+        Dim lineText As String
         If userstatus = 0 Then
             ' Demo users may load only 15 entries.
             maxsize = 15
@@ -30,20 +30,20 @@ Partial Friend Class SetUp
         usererr = False
         loaded = False
 
-        Dim q, nc As Short
-        Dim perh, engh, lath As String
-        Dim err As Short, eoc As Boolean, qevs As Short
+        Dim q, colonPos As Short
+        Dim reference, values As String
+        Dim field As Short, found As Boolean, person As Short
 
-        tei = vocArrLst(L)
+        lineText = vocArrLst(L)
         L += 1
         ' The first line must match this header exactly; otherwise loaded stays False.
-        If Not (tei = "* Sententiae Latinae Data File") Then
+        If Not (lineText = "* Sententiae Latinae Data File") Then
             If nosound = False Then
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            tei = "This is not a Sententiae Latinae data file."
-            MessageEs.UserMInfo.Text = tei
+            lineText = "This is not a Sententiae Latinae data file."
+            MessageEs.UserMInfo.Text = lineText
             MessageEs.ShowDialog(Me)
             Return
         End If
@@ -55,50 +55,49 @@ Partial Friend Class SetUp
             System.Windows.Forms.Application.DoEvents()
             ' Blank lines and lines starting with "." are skipped.
             Do
-                tei = vocArrLst(L)
+                lineText = vocArrLst(L)
                 L += 1
-                tei = VB.Trim(tei)
-            Loop Until (tei <> "" And VB.Left(tei, 1) <> ".") Or L >= vocArrLst.Count
+                lineText = VB.Trim(lineText)
+            Loop Until (lineText <> "" And VB.Left(lineText, 1) <> ".") Or L >= vocArrLst.Count
             ' The list ended on a skipped line, so there is no entry left to parse.
-            If L >= vocArrLst.Count And (tei = "" Or VB.Left(tei, 1) = ".") Then
+            If L >= vocArrLst.Count And (lineText = "" Or VB.Left(lineText, 1) = ".") Then
                 Exit Do
             End If
 
-            If VB.Left(tei, 1) = "#" Then
+            If VB.Left(lineText, 1) = "#" Then
                 '* check file for content string:
-                tei = Mid(tei, 2)
-                m = InStr(tei, " ")
+                lineText = Mid(lineText, 2)
+                m = InStr(lineText, " ")
                 ' A content line is "#number text". m < 2 means there is no number before a space.
                 If m < 2 Then
                     FileError(word(p, 0), L, 7)
                     Exit Do
                 End If
-                k = Val(VB.Left(tei, m - 1))
+                k = Val(VB.Left(lineText, m - 1))
                 If k < 1 Or k > 100 Then
                     FileError(word(p, 0), L, 7)
                     Exit Do
                 End If
                 ' The number is right-aligned in a six-character column: k=7 gives four spaces
                 ' plus "7", and k=100 gives none. A repeated number overwrites the earlier line.
-                contents(k) = New String(" "c, 2 * (3 - Len(Trim(Str(k))))) + Trim(Str(k)) + "   " + Trim(Mid(tei, m + 1))
+                contents(k) = New String(" "c, 2 * (3 - Len(Trim(Str(k))))) + Trim(Str(k)) + "   " + Trim(Mid(lineText, m + 1))
             Else
                 ' p starts counting at 1, so row 0 of word is never filled. Errors name word(p -
                 ' 1, 0), the previous entry, because the current entry may not be parsed yet.
                 p += 1
-                lath = VB.Left(VB.Right(tei, 2), 1)
                 'comma is field separator
                 For i = 0 To 7
                     ' The first eight comma-ended fields go into columns 0 to 7. An empty field (a
                     ' comma at position 1) leaves the cleared value in place.
-                    k = InStr(tei, ",")
+                    k = InStr(lineText, ",")
                     If k = 0 Then
                         FileError(word(p - 1, 0), L, 2)
                         Exit For
                     End If
-                    If k > 1 Then word(p, i) = VB.Left(tei, k - 1)
-                    tei = Mid(tei, k + 1)
+                    If k > 1 Then word(p, i) = VB.Left(lineText, k - 1)
+                    lineText = Mid(lineText, k + 1)
                 Next i
-                word(p, 8) = tei
+                word(p, 8) = lineText
                 If usererr = True Then
                     Exit Do
                 End If
@@ -188,27 +187,27 @@ Partial Friend Class SetUp
                 '* Read exceptions
                 If VB.Right(word(p, 7), 1) = "x" Or VB.Right(word(p, 7), 1) = "d" Then
                     ' A missing exception line after the last entry reads as empty and is refused.
-                    If L < vocArrLst.Count Then tei = vocArrLst(L) Else tei = ""
+                    If L < vocArrLst.Count Then lineText = vocArrLst(L) Else lineText = ""
                     L += 1
-                    tei = VB.Trim(tei)
-                    If VB.Left(tei, 1) <> "$" Then
+                    lineText = VB.Trim(lineText)
+                    If VB.Left(lineText, 1) <> "$" Then
                         FileError(word(p - 1, 0), L, 9)
                     Else
-                        k = InStr(tei, ",")
+                        k = InStr(lineText, ",")
                         If k = 0 Then
                             FileError(word(p - 1, 0), L, 9)
                         Else
                             ' The text between "$" and the first comma must match this entry's
                             ' field 0.
-                            If Mid(tei, 2, k - 2) <> word(p, 0) Then
+                            If Mid(lineText, 2, k - 2) <> word(p, 0) Then
                                 FileError(word(p - 1, 0), L, 9)
                             Else
-                                tei = Mid(tei, k + 1)
-                                word(p, 9) = tei : word(p, 10) = ""
-                                k = InStr(tei, ",")
+                                lineText = Mid(lineText, k + 1)
+                                word(p, 9) = lineText : word(p, 10) = ""
+                                k = InStr(lineText, ",")
                                 If k > 0 Then
-                                    word(p, 9) = VB.Left(tei, k - 1)
-                                    word(p, 10) = Mid(tei, k + 1)
+                                    word(p, 9) = VB.Left(lineText, k - 1)
+                                    word(p, 10) = Mid(lineText, k + 1)
                                     If InStr(word(p, 10), ",") > 0 Then
                                         FileError(word(p - 1, 0), L, 10)
                                     End If
@@ -225,13 +224,13 @@ Partial Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            tei = "The maximum number of items "
-            tei = tei + "(" + Trim(Str(maxsize)) + ") for a "
+            lineText = "The maximum number of items "
+            lineText = lineText + "(" + Trim(Str(maxsize)) + ") for a "
             If userstatus = 0 Then
-                tei = tei + "demo "
+                lineText = lineText + "demo "
             End If
-            tei = tei + "sentence data file has now been loaded."
-            MessageWs.UserMInfo.Text = tei
+            lineText = lineText + "sentence data file has now been loaded."
+            MessageWs.UserMInfo.Text = lineText
             MessageWs.ShowDialog(Me)
         End If
 
@@ -258,43 +257,43 @@ Partial Friend Class SetUp
                 ' "|", each item of the form name:digit\ is replaced by the number of the entry
                 ' whose field 0 equals name and whose field 2 has the same value as digit. For
                 ' example, if entry 5 is "is" with field 2 "3", then "is:3\" becomes "5\".
-                For err = 9 To 10
-                    If word(i, err) <> "" Then
-                        If VB.Right(word(i, err), 1) = "|" Then
+                For field = 9 To 10
+                    If word(i, field) <> "" Then
+                        If VB.Right(word(i, field), 1) = "|" Then
                             FileError2(word(i, 0), 3)
                             Exit For
                         End If
-                        k = InStr(word(i, err), "|")
+                        k = InStr(word(i, field), "|")
                         If k = 0 Then
                             Continue For
                         End If
                         n = k + 1
-                        engh = Mid(word(i, err), n)
+                        values = Mid(word(i, field), n)
                         Do ' Loop of tense-mood enclitic pronouns 
-                            k = InStr(engh, "\")
+                            k = InStr(values, "\")
                             If k > 0 Then
-                                perh = VB.Left(engh, k - 1)
-                                nc = InStr(perh, ":")
+                                reference = VB.Left(values, k - 1)
+                                colonPos = InStr(reference, ":")
                                 ' The colon must be the second-to-last character, so the reference
                                 ' number is always a single digit.
-                                If nc <> Len(perh) - 1 Then
+                                If colonPos <> Len(reference) - 1 Then
                                     FileError2(word(i, 0), 1)
                                     Exit Do
                                 End If
                                 'the following loop does a brute force search of the enclitics to
                                 'find a match, and then converts the enclitic string to numeric values.
-                                eoc = False
+                                found = False
                                 For m = 1 To p
                                     ' This is a linear search, and the first matching entry wins.
                                     ' Replace changes only the first copy of the text, which is this
                                     ' item, as the items before it are numbers already.
-                                    If word(m, 0) = VB.Left(perh, nc - 1) And Val(word(m, 2)) = Val(VB.Right(perh, 1)) Then
-                                        eoc = True : word(i, err) = Replace(word(i, err), perh, Trim(Str(m)), 1, 1)
+                                    If word(m, 0) = VB.Left(reference, colonPos - 1) And Val(word(m, 2)) = Val(VB.Right(reference, 1)) Then
+                                        found = True : word(i, field) = Replace(word(i, field), reference, Trim(Str(m)), 1, 1)
                                         Exit For
                                     End If
                                 Next
-                                If eoc = False Then FileError2(word(i, 0), 2) : Exit Do
-                                engh = Mid(engh, k + 1)
+                                If found = False Then FileError2(word(i, 0), 2) : Exit Do
+                                values = Mid(values, k + 1)
                             End If
                         Loop Until k = 0
                         If usererr = True Then
@@ -312,8 +311,8 @@ Partial Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            tei = "'Sententiae Latinae' can not start without a valid data file."
-            MessageEs.UserMInfo.Text = tei
+            lineText = "'Sententiae Latinae' can not start without a valid data file."
+            MessageEs.UserMInfo.Text = lineText
             MessageEs.ShowDialog(Me)
             Return
         End If
@@ -323,56 +322,56 @@ Partial Friend Class SetUp
             ' Resources str101 to str110 each hold 12 values. Every value, including the last,
             ' must be followed by a comma, because Left with a negative length throws an
             ' exception.
-            engh = My.Resources.ResourceManager.GetString("str" + CStr(101 + i)) : 'Read in pre-prepared endings
+            values = My.Resources.ResourceManager.GetString("str" + CStr(101 + i)) : 'Read in pre-prepared endings
             For m = 0 To 11
-                ending(i, m) = (VB.Left(engh, InStr(engh, ",") - 1))
-                engh = Mid(engh, InStr(engh, ",") + 1)
+                ending(i, m) = (VB.Left(values, InStr(values, ",") - 1))
+                values = Mid(values, InStr(values, ",") + 1)
             Next m
         Next i
         For i = 0 To 7
-            engh = My.Resources.ResourceManager.GetString("str" + CStr(121 + i)) : 'Read in pre-prepared person data, etc.
+            values = My.Resources.ResourceManager.GetString("str" + CStr(121 + i)) : 'Read in pre-prepared person data, etc.
             'data ends with a comma, not cr or lf.
-            perp(i) = VB.Left(engh, InStr(engh, ",") - 1)
-            engh = Mid(engh, InStr(engh, ",") + 1)
-            engp(i) = VB.Left(engh, InStr(engh, ",") - 1)
-            engh = Mid(engh, InStr(engh, ",") + 1)
+            perp(i) = VB.Left(values, InStr(values, ",") - 1)
+            values = Mid(values, InStr(values, ",") + 1)
+            engp(i) = VB.Left(values, InStr(values, ",") - 1)
+            values = Mid(values, InStr(values, ",") + 1)
             For m = 0 To 2
-                latp(i, m) = VB.Left(engh, InStr(engh, ",") - 1)
-                engh = Mid(engh, InStr(engh, ",") + 1)
+                latp(i, m) = VB.Left(values, InStr(values, ",") - 1)
+                values = Mid(values, InStr(values, ",") + 1)
             Next m
         Next i
 
         '* These are the tense, mood, & passive voice flags.
         '* Load pre-calculated values.
-        engh = My.Resources.str129
+        values = My.Resources.str129
         For m = 0 To 5
-            ptens(m) = VB.Left(engh, InStr(engh, ",") - 1)
-            engh = Mid(engh, InStr(engh, ",") + 1)
+            ptens(m) = VB.Left(values, InStr(values, ",") - 1)
+            values = Mid(values, InStr(values, ",") + 1)
         Next m
-        engh = My.Resources.str130
+        values = My.Resources.str130
         For m = 0 To 5
-            pmood(m) = VB.Left(engh, InStr(engh, ",") - 1)
-            engh = Mid(engh, InStr(engh, ",") + 1)
+            pmood(m) = VB.Left(values, InStr(values, ",") - 1)
+            values = Mid(values, InStr(values, ",") + 1)
         Next m
-        engh = My.Resources.str131
+        values = My.Resources.str131
         For m = 0 To 2
-            pvoic(m) = VB.Left(engh, InStr(engh, ",") - 1)
-            engh = Mid(engh, InStr(engh, ",") + 1)
+            pvoic(m) = VB.Left(values, InStr(values, ",") - 1)
+            values = Mid(values, InStr(values, ",") + 1)
         Next m
-        engh = My.Resources.str132
+        values = My.Resources.str132
         For m = 0 To 23
-            etens(m) = VB.Left(engh, InStr(engh, ",") - 1)
-            engh = Mid(engh, InStr(engh, ",") + 1)
+            etens(m) = VB.Left(values, InStr(values, ",") - 1)
+            values = Mid(values, InStr(values, ",") + 1)
         Next m
         For q = 0 To 4
             For m = 0 To 1
                 ' q * 2 + m selects resources str141 to str150; for example, q=2 and m=1 gives
                 ' str146. Each resource holds ten values.
-                engh = My.Resources.ResourceManager.GetString("str" + CStr(141 + q * 2 + m))
-                For qevs = 0 To 9
-                    pronouns(qevs, q, m) = VB.Left(engh, InStr(engh, ",") - 1)
-                    engh = Mid(engh, InStr(engh, ",") + 1)
-                Next qevs
+                values = My.Resources.ResourceManager.GetString("str" + CStr(141 + q * 2 + m))
+                For person = 0 To 9
+                    pronouns(person, q, m) = VB.Left(values, InStr(values, ",") - 1)
+                    values = Mid(values, InStr(values, ",") + 1)
+                Next person
             Next m
         Next q
         ' loaded is set only after the file and every table have loaded without error.

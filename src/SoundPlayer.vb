@@ -73,15 +73,15 @@ Module SoundPlayer
     End Sub
 
     Public Function ConvertToShortPath(ByVal longpath As String) As String
-        Dim tempax As Integer
-        Dim shortpath1 As String = Space(Len(longpath))
-        tempax = GetShortPathName(longpath, shortpath1, Len(shortpath1))
+        Dim length As Integer
+        Dim shortpath As String = Space(Len(longpath))
+        length = GetShortPathName(longpath, shortpath, Len(shortpath))
         ' A return larger than the buffer means the buffer was too small, and 0 that the call
         ' failed, so the long path is used.
-        If tempax > Len(longpath) Or tempax = 0 Then 'getshortpathname failed
+        If length > Len(longpath) Or length = 0 Then 'getshortpathname failed
             ConvertToShortPath = longpath
         Else
-            ConvertToShortPath = Left(shortpath1, tempax)
+            ConvertToShortPath = Left(shortpath, length)
         End If
     End Function
 

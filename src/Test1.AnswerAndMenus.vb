@@ -2,12 +2,12 @@ Partial Class Test1
     Inherits System.Windows.Forms.Form
 
     Private Sub UserAnswerJoin()
-        Dim uansparts(1) As String, tcest(2) As String
+        Dim uansparts(1) As String, prefixes(2) As String
         ' Any ! or ? typed into the English part is dropped, because the closing mark is added
         ' later from verbrightchar.
         If InStr(useranswerpart(1, 0), "!") > 0 Then useranswerpart(1, 0) = Replace(useranswerpart(1, 0), "!", "")
         If InStr(useranswerpart(1, 0), "?") > 0 Then useranswerpart(1, 0) = Replace(useranswerpart(1, 0), "?", "")
-        Dim uj As Short
+        Dim row As Short
         ' uans is only ever appended to below, so both slots must start empty on every call.
         Array.Clear(uans, 0, uans.Length)
         ' -(x = y) turns a VB Boolean (True = -1) into a column index: 1 when the match holds,
@@ -22,24 +22,24 @@ Partial Class Test1
                 If useranswerpart(0, -(useradj = Nothing)) <> "" Then uans(1) = "{\cf6\~" & useranswerpart(0, -(useradj = Nothing)) & "} "
                 If useranswerpart(1, 0) <> "" Then uans(1) = uans(1) & "{\cf11 " & useranswerpart(1, 0) & "} "
             End If
-            For uj = 0 To 1
-                uans(0) = uans(0) & useranswerpart(uj, -(useradj = uj))
-                If useranswerpart(uj, -(useradj = uj)) <> "" Then uans(0) = uans(0) & " "
+            For row = 0 To 1
+                uans(0) = uans(0) & useranswerpart(row, -(useradj = row))
+                If useranswerpart(row, -(useradj = row)) <> "" Then uans(0) = uans(0) & " "
             Next
         Else
 
             Array.Clear(uansparts, 0, uansparts.Length)
-            Array.Clear(tcest, 0, tcest.Length)
+            Array.Clear(prefixes, 0, prefixes.Length)
 
             ' For a question, check whether the English part starts with an auxiliary verb
             ' (am, is, be, are, was, had, were, will).
-            tcest(0) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 3)
-            tcest(1) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 4)
-            tcest(2) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 5)
+            prefixes(0) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 3)
+            prefixes(1) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 4)
+            prefixes(2) = Microsoft.VisualBasic.Left(useranswerpart(1, 0), 5)
             ' The trailing space in each prefix matches whole words only, so "isle" or "wasp" is
             ' not taken for an auxiliary.
-            If tcest(0) = "am " Or tcest(0) = "is " Or tcest(0) = "be " Or tcest(1) = "are " Or tcest(1) = "was " Or tcest(1) = "had " Or _
-                    tcest(2) = "were " Or tcest(2) = "will " Then
+            If prefixes(0) = "am " Or prefixes(0) = "is " Or prefixes(0) = "be " Or prefixes(1) = "are " Or prefixes(1) = "was " Or prefixes(1) = "had " Or _
+                    prefixes(2) = "were " Or prefixes(2) = "will " Then
 
                 ' Move the auxiliary verb in front of the subject.
                 uansparts(0) = Mid(useranswerpart(1, 0), InStr(useranswerpart(1, 0), " ") + 1)
@@ -64,56 +64,56 @@ Partial Class Test1
 
         End If
 
-        For uj = 2 To 4
+        For row = 2 To 4
             If endhe Then
-                If uj = 2 And useranswerpart(2, -(useradj = 2)) <> "" Then uans(1) = uans(1) & "{\cf2 " & useranswerpart(2, -(useradj = 2)) & "}"
-                If uj = 3 And useranswerpart(3, -(useradj = 3)) <> "" Then uans(1) = uans(1) & "{\cf10 " & useranswerpart(3, -(useradj = 3)) & "}"
-                If uj = 4 And useranswerpart(4, -(useradj = 4)) <> "" Then uans(1) = uans(1) & "{\cf12 " & useranswerpart(4, -(useradj = 4)) & "}"
-                If useranswerpart(uj, -(useradj = uj)) <> "" Then uans(1) = uans(1) & " "
+                If row = 2 And useranswerpart(2, -(useradj = 2)) <> "" Then uans(1) = uans(1) & "{\cf2 " & useranswerpart(2, -(useradj = 2)) & "}"
+                If row = 3 And useranswerpart(3, -(useradj = 3)) <> "" Then uans(1) = uans(1) & "{\cf10 " & useranswerpart(3, -(useradj = 3)) & "}"
+                If row = 4 And useranswerpart(4, -(useradj = 4)) <> "" Then uans(1) = uans(1) & "{\cf12 " & useranswerpart(4, -(useradj = 4)) & "}"
+                If useranswerpart(row, -(useradj = row)) <> "" Then uans(1) = uans(1) & " "
             End If
-            uans(0) = uans(0) & useranswerpart(uj, -(useradj = uj))
-            If useranswerpart(uj, -(useradj = uj)) <> "" Then uans(0) = uans(0) & " "
+            uans(0) = uans(0) & useranswerpart(row, -(useradj = row))
+            If useranswerpart(row, -(useradj = row)) <> "" Then uans(0) = uans(0) & " "
         Next
 
         Dim nstring As String
-        For uj = 0 To 1
+        For row = 0 To 1
             ' Trim first, then collapse repeated spaces until none are left. InStr returning
             ' Nothing means 0, so no match.
-            uans(uj) = Trim(uans(uj))
+            uans(row) = Trim(uans(row))
             Do
-                uans(uj) = Replace(uans(uj), "  ", " ")
-            Loop Until InStr(uans(uj), "  ") = Nothing
+                uans(row) = Replace(uans(row), "  ", " ")
+            Loop Until InStr(uans(row), "  ") = Nothing
 
-            If uans(uj) <> "" Then
-                uans(uj) = uans(uj) & "."
+            If uans(row) <> "" Then
+                uans(row) = uans(row) & "."
                 ' verbindex is -1 until a verb is chosen, and then every sentence ends with a full
                 ' stop.
                 If verbindex > -1 Then
                     ' Replace acts on every "." in the string, not only the one just added.
-                    If verbrightchar = "!" Then uans(uj) = Replace(uans(uj), ".", "!")
-                    If verbrightchar = "?" Then uans(uj) = Replace(uans(uj), ".", "?")
+                    If verbrightchar = "!" Then uans(row) = Replace(uans(row), ".", "!")
+                    If verbrightchar = "?" Then uans(row) = Replace(uans(row), ".", "?")
                 End If
 
                 ' Lower-case words that do not start the sentence.
                 nstring = " "
                 ' In the RTF text a word is followed by "}" where its colour group closes, so the
                 ' pronoun patterns end with "}" instead of a space.
-                If uj = 1 Then nstring = "}"
-                uans(uj) = Replace(uans(uj), " The ", " the ")
-                uans(uj) = Replace(uans(uj), " This ", " this ")
-                uans(uj) = Replace(uans(uj), " These ", " these ")
-                uans(uj) = Replace(uans(uj), " That ", " that ")
-                uans(uj) = Replace(uans(uj), " Those ", " those ")
-                uans(uj) = Replace(uans(uj), " My ", " my ")
-                uans(uj) = Replace(uans(uj), " Your ", " your ")
-                uans(uj) = Replace(uans(uj), " Our ", " our ")
-                uans(uj) = Replace(uans(uj), " You ", " you ")
-                uans(uj) = Replace(uans(uj), " S/he" & nstring, " s/he" & nstring)
-                uans(uj) = Replace(uans(uj), " He" & nstring, " he" & nstring)
-                uans(uj) = Replace(uans(uj), " She" & nstring, " she" & nstring)
-                uans(uj) = Replace(uans(uj), " It" & nstring, " it" & nstring)
-                uans(uj) = Replace(uans(uj), " We" & nstring, " we" & nstring)
-                uans(uj) = Replace(uans(uj), " They" & nstring, " they" & nstring)
+                If row = 1 Then nstring = "}"
+                uans(row) = Replace(uans(row), " The ", " the ")
+                uans(row) = Replace(uans(row), " This ", " this ")
+                uans(row) = Replace(uans(row), " These ", " these ")
+                uans(row) = Replace(uans(row), " That ", " that ")
+                uans(row) = Replace(uans(row), " Those ", " those ")
+                uans(row) = Replace(uans(row), " My ", " my ")
+                uans(row) = Replace(uans(row), " Your ", " your ")
+                uans(row) = Replace(uans(row), " Our ", " our ")
+                uans(row) = Replace(uans(row), " You ", " you ")
+                uans(row) = Replace(uans(row), " S/he" & nstring, " s/he" & nstring)
+                uans(row) = Replace(uans(row), " He" & nstring, " he" & nstring)
+                uans(row) = Replace(uans(row), " She" & nstring, " she" & nstring)
+                uans(row) = Replace(uans(row), " It" & nstring, " it" & nstring)
+                uans(row) = Replace(uans(row), " We" & nstring, " we" & nstring)
+                uans(row) = Replace(uans(row), " They" & nstring, " they" & nstring)
             End If
         Next
 
@@ -193,64 +193,64 @@ Partial Class Test1
     ''' </summary>
     Private Sub ShowTranslationHint(Optional ByVal N As Short = Nothing)
         If Not thint Then Exit Sub
-        Dim addTint1, addTint2 As String
+        Dim hintStart, hintEnd As String
         Select Case N
             Case 0
-                addTint1 = "\f1\fs28\cf2 Work out the \cf13 ending of the verb \cf2 first to get the "
-                addTint2 = "\cf11 person\cf2 , \cf11 number\cf2 , \cf11 tense\cf2 , and \cf11 voice"
-                If levelopt = 4 Then addTint2 = "\cf11 person\cf2 , \cf11 number\cf2 , and \cf11 tense"
+                hintStart = "\f1\fs28\cf2 Work out the \cf13 ending of the verb \cf2 first to get the "
+                hintEnd = "\cf11 person\cf2 , \cf11 number\cf2 , \cf11 tense\cf2 , and \cf11 voice"
+                If levelopt = 4 Then hintEnd = "\cf11 person\cf2 , \cf11 number\cf2 , and \cf11 tense"
                 If levelopt < 4 Then
-                    addTint2 = "\cf11 person \cf2 / \cf11 number \cf2 (\cf12 I\cf2 , \cf12 you (s)\cf2 , \cf12 he/she/it\cf2 , \cf12 we\cf2 , \cf12 you (p)\cf2 , \cf12 they\cf2 )"
+                    hintEnd = "\cf11 person \cf2 / \cf11 number \cf2 (\cf12 I\cf2 , \cf12 you (s)\cf2 , \cf12 he/she/it\cf2 , \cf12 we\cf2 , \cf12 you (p)\cf2 , \cf12 they\cf2 )"
                     If levelopt = 2 Or levelopt = 3 Then
-                        addTint2 = addTint2 & " and \cf11 tense"
+                        hintEnd = hintEnd & " and \cf11 tense"
                     End If
                 End If
-                addTint2 = addTint2 & "\cf2 ."
+                hintEnd = hintEnd & "\cf2 ."
 
             Case 1
-                addTint1 = "\f1\fs28\cf2 As you have chosen a \cf13 Singular Subject\cf2 , "
-                addTint2 = "check that the \cf11 verb \cf2 has a \cf13 'he/she/it' \cf2 ending to agree with it."
+                hintStart = "\f1\fs28\cf2 As you have chosen a \cf13 Singular Subject\cf2 , "
+                hintEnd = "check that the \cf11 verb \cf2 has a \cf13 'he/she/it' \cf2 ending to agree with it."
 
             Case 2
-                addTint1 = "\f1\fs28\cf2 As you have chosen a \cf13 Plural Subject\cf2 , "
-                addTint2 = "check that the \cf11 verb \cf2 has a \cf13 'they' \cf2 ending to agree with it."
+                hintStart = "\f1\fs28\cf2 As you have chosen a \cf13 Plural Subject\cf2 , "
+                hintEnd = "check that the \cf11 verb \cf2 has a \cf13 'they' \cf2 ending to agree with it."
 
             Case 3
-                addTint1 = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'I'\cf2 , \cf13 'we'\cf2 , or \cf13 'you' \cf2 ending, "
-                addTint2 = "this ending is the \cf13 Subject \cf2 of the sentence."
+                hintStart = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'I'\cf2 , \cf13 'we'\cf2 , or \cf13 'you' \cf2 ending, "
+                hintEnd = "this ending is the \cf13 Subject \cf2 of the sentence."
 
             Case 4
-                addTint1 = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'he/she/it' \cf2 ending, "
-                addTint2 = "see if there is a \cf13 Singular Subject \cf2 to agree with it."
+                hintStart = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'he/she/it' \cf2 ending, "
+                hintEnd = "see if there is a \cf13 Singular Subject \cf2 to agree with it."
 
             Case 5
-                addTint1 = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'they' \cf2 ending, "
-                addTint2 = "see if there is a \cf13 Plural Subject \cf2 to agree with it."
+                hintStart = "\f1\fs28\cf2 If the \cf11 verb \cf2 has a \cf13 'they' \cf2 ending, "
+                hintEnd = "see if there is a \cf13 Plural Subject \cf2 to agree with it."
 
             Case 6
-                addTint1 = "\f1\fs28\cf2 Find the \cf13 Object \cf2 (if any) \cf12  [Usual endings:- \cf11 -am/-um/-em \cf10 (Sing.)" & _
+                hintStart = "\f1\fs28\cf2 Find the \cf13 Object \cf2 (if any) \cf12  [Usual endings:- \cf11 -am/-um/-em \cf10 (Sing.)" & _
                     "\cf12 , \cf11 -as/-os/-a \cf10 (Plur.)\cf12 ]\cf2 ."
-                addTint2 = ""
+                hintEnd = ""
 
             Case 7
-                addTint1 = "\f1\fs28\cf2 Look for an \cf13 Indirect Object \cf2 if the verb means e.g. "
-                addTint2 = "\cf11 say\cf2 , \cf11 reply\cf2 , \cf11 give\cf2 , \cf11 hand over\cf2 , \cf11 show \cf10 (to ...)\cf2" & _
+                hintStart = "\f1\fs28\cf2 Look for an \cf13 Indirect Object \cf2 if the verb means e.g. "
+                hintEnd = "\cf11 say\cf2 , \cf11 reply\cf2 , \cf11 give\cf2 , \cf11 hand over\cf2 , \cf11 show \cf10 (to ...)\cf2" & _
                     " ; or \cf11 prepare \cf10 (for ...)\cf2 ."
 
             Case 8
-                addTint1 = "\f1\fs28\cf2 If there are any words left to translate, these will be the \cf13 Rest \cf2 " & _
+                hintStart = "\f1\fs28\cf2 If there are any words left to translate, these will be the \cf13 Rest \cf2 " & _
                     "(usually a \cf11 Prepositional Phrase \cf2 or an \cf11 Adverb\cf2 )."
-                addTint2 = ""
+                hintEnd = ""
 
             Case 9
-                addTint1 = "\f1\fs28\cf2 Always work out the \cf13 Subject \cf2 with the \cf13 Verb \cf2 "
-                addTint2 = "as \cf12 the ending of the Verb must always be or agree with the Subject \cf2."
+                hintStart = "\f1\fs28\cf2 Always work out the \cf13 Subject \cf2 with the \cf13 Verb \cf2 "
+                hintEnd = "as \cf12 the ending of the Verb must always be or agree with the Subject \cf2."
 
             Case Else
-                addTint1 = "\f1\fs28\cf10 (No translation hint available.)"
-                addTint2 = ""
+                hintStart = "\f1\fs28\cf10 (No translation hint available.)"
+                hintEnd = ""
         End Select
-        TranslationHint.Rtf = rtfheader & addTint1 & addTint2 & "}"
+        TranslationHint.Rtf = rtfheader & hintStart & hintEnd & "}"
     End Sub
 
     Private Sub EndHigh_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
@@ -297,11 +297,8 @@ Partial Class Test1
     End Sub
 
     Private Sub Test1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim gg As Short = e.KeyCode
-        Dim hh As Short = e.KeyData \ &H10000
-        ' Key codes 114 and 115 are F3 and F4.
-        If gg = 114 Then ToggleMidi()
-        If gg = 115 Then ToggleWave()
+        If e.KeyCode = Keys.F3 Then ToggleMidi()
+        If e.KeyCode = Keys.F4 Then ToggleWave()
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click

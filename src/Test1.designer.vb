@@ -7,7 +7,7 @@ Partial Class Test1
         InitializeComponent()
     End Sub
 
-    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
         If Disposing Then
@@ -18,7 +18,7 @@ Partial Class Test1
         MyBase.Dispose(Disposing)
     End Sub
 
-    'Requerido por el Diseñador de Windows Forms
+    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
     Public WithEvents MarkAnalysis As System.Windows.Forms.RichTextBox

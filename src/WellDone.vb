@@ -1,21 +1,21 @@
 Friend Class WellDone
     Private StarCount As Short
     Private Sub WellDone_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Labl As PictureBox
+        Dim star As PictureBox
         Dim Indx As Short
 
         ' Stars 0-13 start shown and 14-27 hidden; star n shares its spot with star n+14, so each
         ' pair shows one star.
         For Indx = 0 To 13
-            Labl = Controls.Find("_Star_" & CStr(Indx), True)(0)
-            Labl.Visible = True
-            Labl.Parent = Panel1
+            star = Controls.Find("_Star_" & CStr(Indx), True)(0)
+            star.Visible = True
+            star.Parent = Panel1
         Next
 
         For Indx = 14 To 27
-            Labl = Controls.Find("_Star_" & CStr(Indx), True)(0)
-            Labl.Visible = False
-            Labl.Parent = Panel1
+            star = Controls.Find("_Star_" & CStr(Indx), True)(0)
+            star.Visible = False
+            star.Parent = Panel1
         Next
 
         StarCount = 0
