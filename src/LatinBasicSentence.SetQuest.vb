@@ -396,9 +396,9 @@ Partial Module LatinBasicSentence
             If Right(word(PresVNum, 0), 1) = "%" Then ablativeobject = True
 
             If dativeobject = True Or genitiveobject = True Or ablativeobject = True Then
-                ' Strips the ~, # or % marker from the shared word table for this attempt. The
-                ' matching lines near the end of the attempt, and before a failed noun draw leaves,
-                ' put it back, and they must stay paired.
+                ' Strips the ~, # or % marker from the shared word table for this attempt.
+                ' RestoreVerbMarkers puts it back at the end of the attempt, and before a failed
+                ' noun draw leaves.
                 word(PresVNum, 0) = Left(word(PresVNum, 0), Len(word(PresVNum, 0)) - 1)
             End If
             PerfPronPassive = False
@@ -564,10 +564,7 @@ Partial Module LatinBasicSentence
                         If RunNum > 999 Then
                             selecterr = True
                             ' The markers stripped above go back, as at the end of an attempt.
-                            If dativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "~"
-                            If genitiveobject Then word(PresVNum, 0) = word(PresVNum, 0) & "#"
-                            If ablativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "%"
-                            If nopersonalpassive Then word(PresVNum, 2) = "*" & word(PresVNum, 2)
+                            RestoreVerbMarkers(PresVNum)
                             Exit Sub
                         End If
                     End If
@@ -798,10 +795,7 @@ Partial Module LatinBasicSentence
                     If RunNum > 999 Then
                         selecterr = True
                         ' The markers stripped above go back, as at the end of an attempt.
-                        If dativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "~"
-                        If genitiveobject Then word(PresVNum, 0) = word(PresVNum, 0) & "#"
-                        If ablativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "%"
-                        If nopersonalpassive Then word(PresVNum, 2) = "*" & word(PresVNum, 2)
+                        RestoreVerbMarkers(PresVNum)
                         Exit Sub
                     End If
 
@@ -1451,13 +1445,8 @@ Partial Module LatinBasicSentence
             ' narra needs an object.
             If word(PresVNum, 0) = "narra" And PresPNum = -1 Then Obj = False
 
-            ' Restores the case markers stripped earlier so the table is unchanged for the next
-            ' draw.
-            If dativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "~"
-            If genitiveobject Then word(PresVNum, 0) = word(PresVNum, 0) & "#"
-            If ablativeobject Then word(PresVNum, 0) = word(PresVNum, 0) & "%"
-
-            If nopersonalpassive Then word(PresVNum, 2) = "*" & word(PresVNum, 2)
+            ' Restores the markers stripped earlier so the table is unchanged for the next draw.
+            RestoreVerbMarkers(PresVNum)
 
             ' No noun index may fill two roles in one sentence. The values -1 (none) and -2
             ' (pronoun) are excluded by the > -1 tests.
@@ -1794,6 +1783,17 @@ Partial Module LatinBasicSentence
             If QQ = 0 Then DisplayQuest(PresNNum, PresVNum, PresPNum, PresIONum, PresADNum, PresVName, PrepAssume, nopassive)
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Puts back the ~, # or % marker and the "*" that SetQuest strips from verb W's entry in the
+    ''' shared word table for one attempt, as its flags record them.
+    ''' </summary>
+    Private Sub RestoreVerbMarkers(W As Short)
+        If dativeobject Then word(W, 0) = word(W, 0) & "~"
+        If genitiveobject Then word(W, 0) = word(W, 0) & "#"
+        If ablativeobject Then word(W, 0) = word(W, 0) & "%"
+        If nopersonalpassive Then word(W, 2) = "*" & word(W, 2)
     End Sub
 
 End Module
