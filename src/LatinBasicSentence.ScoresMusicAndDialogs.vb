@@ -74,14 +74,14 @@ Partial Module LatinBasicSentence
             top10(go, 4) = tx0
             ' This flag marks the new entry for the next call, which clears it.
             top10(go, 5) = "1"
-            ' A file in use is tried again; a missing folder (76) or no permission (70) never
-            ' clears, so it ends the loop and is reported below.
+            ' A file in use is tried again (see RetryFileError); other errors end the loop and are
+            ' reported below.
             Do
                 On Error Resume Next
                 Application.DoEvents()
                 Cursor.Current = Cursors.AppStarting
                 F = New StreamWriter(highf1)
-            Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
+            Loop While RetryFileError(Err.Number)
             Cursor.Current = Cursors.Default
             If Err.Number Then
                 MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)
@@ -131,7 +131,7 @@ Partial Module LatinBasicSentence
                 Application.DoEvents()
                 Cursor.Current = Cursors.AppStarting
                 F = New StreamWriter(highf2)
-            Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
+            Loop While RetryFileError(Err.Number)
             Cursor.Current = Cursors.Default
             If Err.Number Then
                 MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)
@@ -189,6 +189,14 @@ Partial Module LatinBasicSentence
         End If
         Exit Sub
     End Sub
+    ''' <summary>
+    ''' True for the file errors (52 to 76) that the high-score tables' open loops try again, as
+    ''' another copy of the program may hold the file for a moment. A missing folder (76) or no
+    ''' permission (70) never clears, so those end the loop.
+    ''' </summary>
+    Private Function RetryFileError(ByVal errorNumber As Integer) As Boolean
+        Return errorNumber >= 52 And errorNumber <= 76 And errorNumber <> 70 And errorNumber <> 76
+    End Function
     Public Sub ZeroTopTen()
         Dim m As Short, af As String
         For m = 0 To 9
@@ -205,7 +213,7 @@ Partial Module LatinBasicSentence
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             F1 = New StreamWriter(highf1)
-        Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
+        Loop While RetryFileError(Err.Number)
         Cursor.Current = Cursors.Default
         If Err.Number Then
             MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)
@@ -234,7 +242,7 @@ Partial Module LatinBasicSentence
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             F2 = New StreamWriter(highf2)
-        Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
+        Loop While RetryFileError(Err.Number)
         Cursor.Current = Cursors.Default
         If Err.Number Then
             MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)
@@ -266,7 +274,7 @@ Partial Module LatinBasicSentence
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             F1 = New StreamReader(highf2)
-        Loop Until Err.Number < 52 Or Err.Number > 76 Or Err.Number = 70 Or Err.Number = 76
+        Loop While RetryFileError(Err.Number)
         Cursor.Current = Cursors.Default
         If Err.Number Then
             MessageE.UserMInfo.Text = "Error " & Err.Number & " : " & ErrorToString(Err.Number)

@@ -381,7 +381,7 @@ Partial Module LatinBasicSentence
             Cursor.Current = Cursors.AppStarting
             fileR = New System.IO.StreamReader(highf1)
             E = Err.Number
-        Loop Until E < 52 Or E > 76 Or E = 70 Or E = 76
+        Loop While RetryFileError(E)
         Cursor.Current = Cursors.Default
         Err.Clear()
         'skip initial information
