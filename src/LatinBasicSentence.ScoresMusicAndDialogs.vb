@@ -199,14 +199,6 @@ Partial Module LatinBasicSentence
     End Function
     Public Sub ZeroTopTen()
         Dim m As Short, af As String
-        For m = 0 To 9
-            HighScore.Controls("_UserName_" & m).Text = "Sententiae Latinae"
-            HighScore.Controls("_UserName_" & m).ForeColor = Color.Blue
-            HighScore.Controls("_UserScoreDate_" & m).Text = Format(System.DateTime.Today, "dd-MM-yy")
-            HighScore.Controls("_UserScore_" & m).Text = "0"
-            HighScore.Controls("_UserResult_" & m).Text = "0/0"
-            top10(m, 0) = "" : top10(m, 1) = "" : top10(m, 2) = "0" : top10(m, 3) = "0/0" : top10(m, 4) = "" : top10(m, 5) = "0"
-        Next m
         Dim F1 As StreamWriter
         Do
             On Error Resume Next
@@ -232,6 +224,16 @@ Partial Module LatinBasicSentence
             F1.WriteLine(Space(2 - Len(af)) + af + "  " + "Sententiae Latinae" + Space(4) + Format(TimeOfDay, "HH:mm") + "  " + Format(System.DateTime.Today, "dd-MM-yy") + Space(12) + "0" + Space(9) + "0/0")
         Next m
         F1.Close()
+        ' The empty rows are shown once the file holds them: the DoEvents above can run
+        ' HighScore_Activated, which loads the rows from the file.
+        For m = 0 To 9
+            HighScore.Controls("_UserName_" & m).Text = "Sententiae Latinae"
+            HighScore.Controls("_UserName_" & m).ForeColor = Color.Blue
+            HighScore.Controls("_UserScoreDate_" & m).Text = Format(System.DateTime.Today, "dd-MM-yy")
+            HighScore.Controls("_UserScore_" & m).Text = "0"
+            HighScore.Controls("_UserResult_" & m).Text = "0/0"
+            top10(m, 0) = "" : top10(m, 1) = "" : top10(m, 2) = "0" : top10(m, 3) = "0/0" : top10(m, 4) = "" : top10(m, 5) = "0"
+        Next m
         Exit Sub
     End Sub
     Public Sub ZeroTop250()

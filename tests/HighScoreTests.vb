@@ -103,6 +103,19 @@ Public Class HighScoreTests
         Assert.That(Forms.HighScore.Controls(button).Enabled, [Is].False)
     End Sub
 
+    ''' <summary>The score window's activation that a window manager still has queued when the top 10 is
+    ''' cleared, as after the clear's question, reloads the rows from the file; they stay empty.</summary>
+    <Test>
+    Public Sub QueuedActivationDuringClearKeepsTheEmptyRows()
+        Finish("Ann", 25, 30, 500, "WellDone")
+        Forms.HighScore.Show()
+        RaiseActivated(Forms.HighScore)
+        Forms.HighScore.BeginInvoke(Sub() SendActivate(Forms.HighScore, 1))
+        ZeroTopTen()
+        Application.DoEvents()
+        Assert.That(Forms.HighScore._UserName_0.Text, Does.Not.Contain("Ann"))
+    End Sub
+
     ''' <summary>The network version takes the login in the format of Files\NameFormat.txt and the passwords from Files\Password.txt.</summary>
     <TestCase("ULU", "alpha", "beta"), TestCase("UL", Nothing, Nothing), TestCase(Nothing, Nothing, Nothing)>
     Public Sub NetworkUserNameAndPasswords(format As String, first As String, second As String)
